@@ -1,0 +1,55 @@
+Partial Class Setting
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents chkSyoto As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSyoto As System.Windows.Forms.TextBox
+    Friend WithEvents Label176 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbtPt2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtPt1 As System.Windows.Forms.RadioButton
+    Friend WithEvents chkZenkaku As System.Windows.Forms.CheckBox
+    Friend WithEvents Label180 As System.Windows.Forms.Label
+    Friend WithEvents rbtYoyakugo2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtYoyakugo1 As System.Windows.Forms.RadioButton
+    Friend WithEvents grpYotakugo As System.Windows.Forms.GroupBox
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents rbtComent3 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtComent1 As System.Windows.Forms.RadioButton
+    Friend WithEvents grpKomento As System.Windows.Forms.GroupBox
+    Friend WithEvents rbtComent2 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbtKihon2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtKihon1 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkDbl As System.Windows.Forms.CheckBox
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label178 As System.Windows.Forms.Label
+    Friend WithEvents txtZenkaku As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents btnOmake As System.Windows.Forms.Button
+    Friend WithEvents lblOmake As System.Windows.Forms.Label
+    Friend WithEvents chkAndOrTakasa As System.Windows.Forms.CheckBox
+    Friend WithEvents chkHikakuTakasa As System.Windows.Forms.CheckBox
+    Friend WithEvents chkBichosei2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtIndexSu As System.Windows.Forms.TextBox
+    Friend WithEvents chkMigisoroe As System.Windows.Forms.CheckBox
+    Friend WithEvents chkHyoName As System.Windows.Forms.CheckBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents chkOnCrlf As System.Windows.Forms.CheckBox
+    Friend WithEvents chkLngSQL As System.Windows.Forms.CheckBox
+    Friend WithEvents chkKakkoSage As System.Windows.Forms.CheckBox
+    Friend WithEvents rbtKakkoRen As System.Windows.Forms.RadioButton
+End Class

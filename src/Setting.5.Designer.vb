@@ -1,0 +1,53 @@
+Partial Class Setting
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents rbtKakkoALL As RadioButton
+    Friend WithEvents txtLngSQL As TextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents chkEndTento As CheckBox
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents GroupBox6 As GroupBox
+    Friend WithEvents chkYoyakuKaigyo05 As CheckBox
+    Friend WithEvents chkYoyakuKaigyo01 As CheckBox
+    Friend WithEvents chkYoyakuKaigyo04 As CheckBox
+    Friend WithEvents chkYoyakuKaigyo02 As CheckBox
+    Friend WithEvents chkYoyakuKaigyo03 As CheckBox
+    Friend WithEvents chkYoyakuKaigyo06 As CheckBox
+    Friend WithEvents chkYoyakuKaigyo08 As CheckBox
+    Friend WithEvents chkYoyakuKaigyo07 As CheckBox
+    Friend WithEvents chkYoyakuKaigyo09 As CheckBox
+    Friend WithEvents chkYoyakuKaigyo As CheckBox
+    Friend WithEvents chkYoyakuKaigyo10 As CheckBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents txtOnSpace As TextBox
+    Friend WithEvents chkOnSpace As CheckBox
+    Friend WithEvents txtImage As TextBox
+    Friend WithEvents btnImageclr As Button
+    Friend WithEvents btnImageShow As Button
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Label18 As Label
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents Label12 As Label
+    Friend WithEvents txtMaxHyo As TextBox
+    Friend WithEvents txtMaxAnd As TextBox
+    Friend WithEvents txtMaxHikaku As TextBox
+    Friend WithEvents txtMaxUpdate As TextBox
+    Friend WithEvents txtMaxAs As TextBox
+    Friend WithEvents CheckBox1 As CheckBox
+    Friend WithEvents chkYoyakuKaigyo11 As CheckBox
+    Friend WithEvents chkVisible17_02 As CheckBox
+    Friend WithEvents Label117 As Label
+    Friend WithEvents Label35 As Label
+    Friend WithEvents Label36 As Label
+    Friend WithEvents Label33 As Label
+    Friend WithEvents Label139 As Label
+    Friend WithEvents Label126 As Label
+    Friend WithEvents Label125 As Label
+    Friend WithEvents Label123 As Label
+    Friend WithEvents Label122 As Label
+    Friend WithEvents Label120 As Label
+    Friend WithEvents Label118 As Label
+End Class
