@@ -61,6 +61,73 @@ Public Class SQLConvert
         AddHandler ctmsStartIchigyo.Click, AddressOf ctmsStartIchigyo_Click
     End Sub
 
+    Private Sub SQLConvert_Load(sender As Object, e As EventArgs)
+        XML.Load()
+        'タスクトレイ用アイコン (0:待機 1～18:アニメーション 19:完了)
+        tasktrayIcons = New System.Drawing.Icon() {My.Resources.SQLCnv,
+            My.Resources.SQLCnv000, My.Resources.SQLCnv010, My.Resources.SQLCnv020, My.Resources.SQLCnv030,
+            My.Resources.SQLCnv040, My.Resources.SQLCnv050, My.Resources.SQLCnv060, My.Resources.SQLCnv070,
+            My.Resources.SQLCnv080, My.Resources.SQLCnv090, My.Resources.SQLCnv100, My.Resources.SQLCnv110,
+            My.Resources.SQLCnv120, My.Resources.SQLCnv130, My.Resources.SQLCnv140, My.Resources.SQLCnv150,
+            My.Resources.SQLCnv160, My.Resources.SQLCnv170, My.Resources.SQLCnvOK}
+        Nfi.Icon = tasktrayIcons(0)
+        SettingSet()
+        Me.Opacity = CInt(XML(6)) / 100
+        'ショートカットキー (Ctrl + b(27))
+        If XML(XML.BIdx(26)) = "1" AndAlso XML(XML.BIdx(27)) <> "" Then
+            hotkeyID = GlobalAddAtom("SQLConvert" & Me.Handle.ToString)
+            RegisterHotKey(Me.Handle, hotkeyID, MOD_CONTROL, CType(Asc(XML(XML.BIdx(27)).ToUpper), Keys))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Applies the settings in XML to the window, the button and the menu items.
+    ''' </summary>
+    Public Sub SettingSet()
+        Me.Size = New Size(CInt(XML(0)), CInt(XML(1)))
+        Me.Location = New Point(CInt(XML(7)), CInt(XML(8)))
+        btnStart.Size = New Size(CInt(XML(2)), CInt(XML(3)))
+        btnStart.Location = New Point(CInt(XML(5)), CInt(XML(4)))
+        btnStart.Text = XML(XML.BIdx(19))
+        ctmsStrSql05.Text = XML(9)
+        ctmsAddStrSel.SelectedIndex = CInt(XML(13))
+        ctmsStrSql04.Text = XML(14)
+        ctmsPgHensu.Text = XML(15)
+        ctmsPgHukaMoji.Text = XML(16)
+        ctmsSqltype.SelectedIndex = CInt(XML(12))
+        Dim items() As ToolStripItem = {ctmsAddStrSel, ctmsAppend, ctmsStrSql01, ctmsStrSql02, ctmsStrSql03, ctmsStrSql04, ctmsStrSql05,
+            ctmsBou01, ctmsTestData, ctmsPg, ctmsPgHensu, ctmsPgHukaMoji, ctmsBou03, ctmsSqltype, ctmsStartConvert, ctmsBou04,
+            ctmsTask, ctmsOption, ctmsEnd, ctmsBou02, ctmsStrConvert, ctmsStartIchigyo}
+        For i As Integer = 0 To UBound(items)
+            items(i).Visible = (XML(XML.VisibleIdx(i)) = "1")
+        Next
+    End Sub
+
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        MyBase.WndProc(m)
+        'ショートカットキーでSQL整形
+        If m.Msg = WM_HOTKEY AndAlso CInt(m.WParam) = hotkeyID Then
+            Dim wstrErrMsg As String = ""
+            Start(wstrErrMsg, False, True, False)
+        End If
+    End Sub
+
+    Private Sub ctmsTask_Click(sender As Object, e As EventArgs)
+        If Me.Visible Then
+            Me.Visible = False
+            Nfi.Visible = True
+            ctmsTask.Text = "ウィンドウの表示"
+        Else
+            Me.Visible = True
+            Nfi.Visible = False
+            ctmsTask.Text = "タスクトレイに移動(&M)"
+        End If
+    End Sub
+
+    Private Sub Nfi_MouseDoubleClick(sender As Object, e As MouseEventArgs)
+        If Not Me.Visible Then ctmsTask_Click(sender, e)
+    End Sub
+
     Private Sub SQLConvert_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ' Only the first two characters are compared, case-insensitively, so /T, /t and /TRAY all
         ' start the form hidden in the notification area.
@@ -915,5 +982,61 @@ Public Class SQLConvert
     Private Sub ctmsSakusha_Click(sender As Object, e As EventArgs)
         Mail.Setting = XML._SettingALL
         Mail.Show()
+    End Sub
+    Private Sub CtmsAppend_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsStrSql01_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsStrSql02_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsStrSql03_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsStrSql05_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsStartConvert_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsOption_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsTestData_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsPg_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsToUpper_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsToLower_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsHanZen_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsZenHan_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsSento_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsHiragana_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsKatakana_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsTxtToTxt_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ctmsStartIchigyo_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Public Sub Start(ByRef strErrMsg As String, blnIchigyo As Boolean, blnfrmMsgFLG As Boolean, blnMsg As Boolean)
     End Sub
 End Class

@@ -875,4 +875,13 @@ Partial Public Class Setting
     Private Sub btnImageclr_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnImageclr.Click
         ImageClr()
     End Sub
+
+    Public Sub XMLSetting(xmlData As XML)
+    End Sub
+
+    Private Sub ImageClr()
+    End Sub
+
+    Private Sub ImageShow()
+    End Sub
 End Class

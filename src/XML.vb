@@ -1,11 +1,10 @@
 Imports System.Xml.Serialization
 
 Partial Public Class XML
-    Private xmlData As XML_DATA
     Private Con As Const_DATA
 
     Public Sub New()
-        Me.xmlData = New XML_DATA()
+        Me.xml = New XML_DATA()
         Me.Con = New Const_DATA()
     End Sub
 
@@ -17,7 +16,7 @@ Partial Public Class XML
             Dim s = New XmlSerializer(GetType(XML_DATA))
             ' FileMode.Create replaces any existing Setting.xml completely.
             Dim fs = New System.IO.FileStream(xmlFileName, System.IO.FileMode.Create)
-            s.Serialize(fs, xmlData)
+            s.Serialize(fs, xml)
             fs.Close()
 
         Catch ex As Exception
@@ -25,5 +24,29 @@ Partial Public Class XML
         End Try
 
     End Sub
+
+    ''' <summary>
+    ''' Setting.xml index of the options dialog's b(i); b(13) is stored nowhere (-1).
+    ''' </summary>
+    Public Shared Function BIdx(ByVal i As Integer) As Integer
+        Select Case i
+            Case 0 To 8 : Return i
+            Case 9 : Return 10
+            Case 10 : Return 11
+            Case 11 : Return 39
+            Case 12 : Return 36
+            Case 13 : Return -1
+            Case Else : Return i + 26
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' Setting.xml index of the options dialog's chkVisible(i).
+    ''' </summary>
+    Public Shared Function VisibleIdx(ByVal i As Integer) As Integer
+        If i <= 18 Then Return i + 17
+        If i <= 20 Then Return i + 18
+        Return 87
+    End Function
 
 End Class
