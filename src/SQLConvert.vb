@@ -108,7 +108,7 @@ Public Class SQLConvert
         'ショートカットキーでSQL整形
         If m.Msg = WM_HOTKEY AndAlso CInt(m.WParam) = hotkeyID Then
             Dim wstrErrMsg As String = ""
-            Start(wstrErrMsg, False, True, False)
+            Start(wstrErrMsg, False, True, True)
         End If
     End Sub
 
@@ -999,6 +999,9 @@ Public Class SQLConvert
     End Sub
 
     Private Sub ctmsStartConvert_Click(sender As Object, e As EventArgs)
+        Dim wstrErrMsg As String = ""
+        'タスクトレイからは処理中画面を表示
+        Start(wstrErrMsg, False, Not Me.Visible, False)
     End Sub
 
     Private Sub ctmsOption_Click(sender As Object, e As EventArgs)
@@ -1035,8 +1038,626 @@ Public Class SQLConvert
     End Sub
 
     Private Sub ctmsStartIchigyo_Click(sender As Object, e As EventArgs)
+        Dim wstrErrMsg As String = ""
+        'タスクトレイからは処理中画面を表示
+        Start(wstrErrMsg, True, Not Me.Visible, False)
     End Sub
 
+    ''' <summary>
+    ''' Formats the SQL on the clipboard (one line when blnIchigyo) and puts the result back. An
+    ''' empty clipboard leaves it as it is and says so in strErrMsg (in a box when blnMsg).
+    ''' </summary>
     Public Sub Start(ByRef strErrMsg As String, blnIchigyo As Boolean, blnfrmMsgFLG As Boolean, blnMsg As Boolean)
+        Dim B As Func(Of Integer, String) = Function(i) XML(Global.SQLConvert.XML.BIdx(i))
+        If Not Clipboard.ContainsText() Then
+            strErrMsg = "クリップボードにテキストがありません。"
+            If blnMsg Then MsgBox(strErrMsg, MsgBoxStyle.Exclamation, "SQLConvert")
+            Exit Sub
+        End If
+        Dim strSQL As String = Clipboard.GetText()
+        Dim strTitle As String = Me.Text
+        Dim strNT As String = Nfi.Text
+        Dim colBtn As Color = btnStart.BackColor
+        Dim colFrm As Color = Me.BackColor
+        '処理中の色 (0:変更なし 1:黒 2:白 3:赤 4:黄 5:青 6:緑)
+        Dim colSyori() As Color = {Color.Empty, Color.Black, Color.White, Color.Red, Color.Yellow, Color.Blue, Color.Green}
+        btnStart.Text = B(20)
+        Dim intColor As Integer = CInt(Val(B(21)))
+        If intColor > 0 AndAlso intColor <= UBound(colSyori) Then
+            btnStart.BackColor = colSyori(intColor)
+            Me.BackColor = colSyori(intColor)
+        End If
+        Tim.Enabled = True
+        If blnfrmMsgFLG Then Syorichu.Show()
+        Try
+            If B(29) = "1" Then strSQL = fncDbl(strSQL)
+            Dim strKekka As String = SqlSeikei(strSQL, XML, blnIchigyo, True, blnfrmMsgFLG)
+            If strKekka <> "" Then Clipboard.SetText(strKekka)
+        Finally
+            Syorichu.Hide()
+            Tim.Enabled = False
+            Nfi.Icon = tasktrayIcons(0)
+            Nfi.Text = strNT
+            Me.Text = strTitle
+            btnStart.Text = B(19)
+            btnStart.BackColor = colBtn
+            Me.BackColor = colFrm
+        End Try
+        '完了をアイコンの点滅で知らせる
+        If B(42) = "1" Then
+            TaskOKCnt = 0
+            TimOK.Enabled = True
+        End If
     End Sub
+#Region "SQL整形"
+    Private Class SqlToken
+        Public Kind As Char        'W:語 S:'文字列' Q:"名前"/[名前] C:コメント P:( ) , ; O:演算子
+        Public Text As String
+        Public Sp As Boolean       '前に空白・改行があった
+        Public Nl As Boolean       '行頭 (前に改行があった)
+    End Class
+
+    Private Class SqlLine
+        Public Indent As Integer
+        Public Text As String = ""
+        Public Comment As String = ""
+        Public Sect As String = ""
+        Public Blk As Integer
+        Public CommaEnd As Boolean
+    End Class
+
+    Private Class SqlKakko
+        Public Kind As Integer     '0:式 1:関数 2:関数(中で改行しない) 3:ブロック
+        Public OpenIndent As Integer
+        Public Base As Integer
+        Public Sect As String
+        Public Blk As Integer
+    End Class
+
+    ''' <summary>
+    ''' Splits SQL into words, literals, quoted names, comments, punctuation and operators.
+    ''' </summary>
+    Private Function fncToken(strSQL As String) As List(Of SqlToken)
+        Dim lst As New List(Of SqlToken)
+        Dim i As Integer = 0
+        Dim n As Integer = strSQL.Length
+        Dim blnSp As Boolean = False
+        Dim blnNl As Boolean = True
+        While i < n
+            Dim c As Char = strSQL(i)
+            Dim j As Integer = i + 1
+            Dim k As Char
+            If c = vbCr OrElse c = vbLf Then
+                blnSp = True
+                blnNl = True
+                i += 1
+                Continue While
+            ElseIf Char.IsWhiteSpace(c) Then
+                blnSp = True
+                i += 1
+                Continue While
+            ElseIf c = "-"c AndAlso j < n AndAlso strSQL(j) = "-"c Then
+                k = "C"c
+                j = strSQL.IndexOfAny({ChrW(13), ChrW(10)}, i)
+                If j < 0 Then j = n
+            ElseIf c = "/"c AndAlso j < n AndAlso strSQL(j) = "*"c Then
+                k = "C"c
+                j = strSQL.IndexOf("*/", i + 2)
+                j = If(j < 0, n, j + 2)
+            ElseIf c = "'"c OrElse c = """"c OrElse c = "["c Then
+                Dim e As Char = If(c = "["c, "]"c, c)
+                k = If(c = "'"c, "S"c, "Q"c)
+                Do
+                    j = strSQL.IndexOf(e, j)
+                    If j < 0 Then
+                        j = n
+                        Exit Do
+                    End If
+                    j += 1
+                    '' は文字列の続き
+                    If j < n AndAlso strSQL(j) = e AndAlso c <> "["c Then j += 1 Else Exit Do
+                Loop
+            ElseIf "(),;".IndexOf(c) >= 0 Then
+                k = "P"c
+            ElseIf "=<>!+-*/%|^&~:".IndexOf(c) >= 0 Then
+                k = "O"c
+                If j < n AndAlso "=<>!|:".IndexOf(strSQL(j)) >= 0 AndAlso "<>!|:".IndexOf(c) >= 0 Then j += 1
+            Else
+                k = "W"c
+                While j < n AndAlso Not Char.IsWhiteSpace(strSQL(j)) AndAlso
+                    ("(),;'""[=<>!+-*/%|^&~:".IndexOf(strSQL(j)) < 0 OrElse (strSQL(j) = "*"c AndAlso strSQL(j - 1) = "."c))
+                    j += 1
+                End While
+            End If
+            lst.Add(New SqlToken With {.Kind = k, .Text = strSQL.Substring(i, j - i), .Sp = blnSp, .Nl = blnNl})
+            blnSp = False
+            blnNl = False
+            i = j
+        End While
+        Return lst
+    End Function
+
+    ''' <summary>
+    ''' Keyword table (Ato or Mae) as word lists with their widths, longest first.
+    ''' </summary>
+    Private Function fncKeyTbl(x As XML, blnAto As Boolean) As List(Of KeyValuePair(Of String(), Integer))
+        Dim lst As New List(Of KeyValuePair(Of String(), Integer))
+        For i As Integer = 0 To If(blnAto, x._AtoCount, x._MaeCount)
+            Dim strKey As String = If(blnAto, x._Ato(i), x._Mae(i))
+            Dim wds() As String = fncToken(strKey).Select(Function(t) t.Text.ToUpper).ToArray
+            If wds.Length > 0 Then lst.Add(New KeyValuePair(Of String(), Integer)(wds, If(blnAto, x._AtoSpace(i), x._MaeSpace(i))))
+        Next
+        Return lst.OrderByDescending(Function(p) p.Key.Length).ToList
+    End Function
+
+    ''' <summary>
+    ''' Longest entry of tbl starting at token i; Nothing when none. Only the words of an entry are
+    ''' matched ("END" of " END,"): punctuation after them is looked at, not taken.
+    ''' </summary>
+    Private Function fncKeyMatch(tbl As List(Of KeyValuePair(Of String(), Integer)), tk As List(Of SqlToken), i As Integer) As Object
+        For Each p In tbl
+            If p.Key.Length = 1 AndAlso "(".Equals(p.Key(0)) OrElse p.Key.Length = 1 AndAlso ")".Equals(p.Key(0)) Then Continue For
+            If i + p.Key.Length > tk.Count Then Continue For
+            Dim blnOK As Boolean = True
+            For j As Integer = 0 To p.Key.Length - 1
+                If tk(i + j).Kind = "C"c OrElse Not tk(i + j).Text.ToUpper.Equals(p.Key(j)) Then
+                    blnOK = False
+                    Exit For
+                End If
+            Next
+            If blnOK Then Return p
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' Formats SQL with the settings and keyword tables of x (one line when blnIchigyo). Start
+    ''' passes blnStart so that the progress and the tray animation move while it works.
+    ''' </summary>
+    Public Function SqlSeikei(strSQL As String, x As XML, blnIchigyo As Boolean, Optional blnStart As Boolean = False, Optional blnfrmMsgFLG As Boolean = False) As String
+        Dim B As Func(Of Integer, String) = Function(i) x(Global.SQLConvert.XML.BIdx(i))
+        Dim tk As List(Of SqlToken) = fncToken(strSQL)
+        If blnStart Then
+            intShinchoku = 0
+            intWariai = tk.Count \ 100
+        End If
+
+        'SQL一行：コメントを除き、空白・改行は1つの空白に
+        If blnIchigyo Then
+            Dim sb As New System.Text.StringBuilder
+            Dim blnSp As Boolean = False
+            For Each t In tk
+                If t.Kind = "C"c Then
+                    blnSp = True
+                    Continue For
+                End If
+                If sb.Length > 0 AndAlso (t.Sp OrElse blnSp) Then sb.Append(" ")
+                sb.Append(t.Text)
+                blnSp = False
+            Next
+            Return sb.ToString
+        End If
+
+        Dim unit As Integer = CInt(Val(B(33)))
+        If unit < 1 Then unit = 1
+        Dim strMode As String = B(18)
+        Dim tblAto = fncKeyTbl(x, True)
+        Dim tblMae = fncKeyTbl(x, False)
+        Dim kakkoAto As Integer = 4
+        Dim kakkoMae As Integer = 0
+        For i As Integer = 0 To x._AtoCount
+            If x._Ato(i) = "(" Then kakkoAto = x._AtoSpace(i)
+        Next
+        For i As Integer = 0 To x._MaeCount
+            If x._Mae(i) = ")" Then kakkoMae = x._MaeSpace(i)
+        Next
+        Dim keyWords As New HashSet(Of String)(tblAto.Concat(tblMae).SelectMany(Function(p) p.Key))
+        Dim yoyakugo As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
+        For i As Integer = 0 To x._ToUpperCount
+            yoyakugo.Add(Trim(x._ToUpper(i)))
+        Next
+        Dim tokusyu03 As New List(Of String)
+        For i As Integer = 0 To x._TokusyuCount03
+            tokusyu03.Add(Trim(x._Tokusyu03(i)).ToUpper)
+        Next
+        '予約語の後で改行しない (b(43)～b(52), b(60))
+        Dim noKaigyo As New Dictionary(Of String, Integer) From {{"SELECT", 43}, {"FROM", 44}, {"WHERE", 45}, {"GROUP BY", 46},
+            {"ORDER BY", 47}, {"UPDATE", 48}, {"MERGE", 49}, {"SET", 50}, {"HAVING", 51}, {"JOIN", 52}, {"ON", 60}}
+        Dim Lvl As Func(Of Integer, Integer) = Function(w) ((w + 1) \ 4) * unit
+
+        '表示する文字 (予約語を大文字に)
+        Dim txt(tk.Count - 1) As String
+        For i As Integer = 0 To tk.Count - 1
+            txt(i) = tk(i).Text
+            If tk(i).Kind = "W"c AndAlso (B(28) = "1" OrElse yoyakugo.Contains(tk(i).Text)) Then txt(i) = tk(i).Text.ToUpper
+        Next
+        '二項演算子か (前後が値)
+        Dim Nikou As Func(Of Integer, Boolean) =
+            Function(i) i > 0 AndAlso i < tk.Count - 1 AndAlso
+                ("WSQ".IndexOf(tk(i - 1).Kind) >= 0 AndAlso Not keyWords.Contains(tk(i - 1).Text.ToUpper) OrElse tk(i - 1).Text = ")") AndAlso
+                ("WSQ".IndexOf(tk(i + 1).Kind) >= 0 AndAlso Not keyWords.Contains(tk(i + 1).Text.ToUpper) OrElse tk(i + 1).Text = "(")
+        Dim Enzan As Func(Of Integer, Boolean) =
+            Function(i) tk(i).Kind = "O"c AndAlso Nikou(i) AndAlso
+                (B(12) = "1" AndAlso {"+", "-", "*", "/", "%"}.Contains(tk(i).Text) OrElse
+                 B(32) = "1" AndAlso {"=", "<", ">", "<=", ">=", "!=", "<>"}.Contains(tk(i).Text))
+
+        Dim lines As New List(Of SqlLine)
+        Dim cur As SqlLine = Nothing
+        Dim blnBreak As Boolean = True
+        Dim pend As Integer = 0
+        Dim stk As New List(Of SqlKakko)
+        Dim base As Integer = 0
+        Dim sect As String = ""
+        Dim blk As Integer = 0
+        Dim nBlk As Integer = 0
+        Dim listOf As New Dictionary(Of Integer, String)
+        Dim blnBetween As Boolean = False
+        Dim iPrev As Integer = -1
+        Dim skip As Integer = 0
+        Dim atoPend As Integer = -1
+
+        Dim AddTok As Action(Of Integer) =
+            Sub(i)
+                If blnBreak OrElse cur Is Nothing Then
+                    cur = New SqlLine With {.Indent = pend, .Sect = sect, .Blk = blk, .Text = txt(i)}
+                    lines.Add(cur)
+                    blnBreak = False
+                Else
+                    Dim blnSp As Boolean = tk(i).Sp
+                    If ",;)".Contains(tk(i).Text) OrElse tk(iPrev).Text = "(" Then
+                        blnSp = False
+                    ElseIf tk(iPrev).Text = "," OrElse Enzan(i) OrElse Enzan(iPrev) Then
+                        blnSp = True
+                    End If
+                    cur.Text &= If(blnSp, " ", "") & txt(i)
+                End If
+                iPrev = i
+            End Sub
+        Dim Kaigyo As Action(Of Integer) =
+            Sub(ind)
+                blnBreak = True
+                pend = ind
+            End Sub
+
+        For i As Integer = 0 To tk.Count - 1
+            Dim t As SqlToken = tk(i)
+            If blnStart Then
+                If B(22) = "1" Then Shincyoku(blnfrmMsgFLG)
+                System.Windows.Forms.Application.DoEvents()
+            End If
+
+            '括弧の中の状態 (3:自由 0:式の括弧 1:関数 2:改行しない)
+            Dim ctx As Integer = 3
+            For j As Integer = stk.Count - 1 To 0 Step -1
+                If stk(j).Kind = 3 Then Exit For
+                If stk(j).Kind = 1 OrElse ctx = 3 Then ctx = stk(j).Kind
+            Next
+            If stk.Exists(Function(p) p.Kind = 2) Then ctx = 2
+
+            'コメント
+            If t.Kind = "C"c Then
+                If strMode = "0" Then
+                    If i + 1 < tk.Count Then tk(i + 1).Sp = True
+                ElseIf strMode = "2" AndAlso Not t.Nl AndAlso cur IsNot Nothing Then
+                    '後ろのコメントは b(10) 桁目へ。次の SQL は次の行
+                    cur.Comment &= If(cur.Comment = "", "", " ") & t.Text
+                    If Not blnBreak AndAlso Not (i + 1 < tk.Count AndAlso tk(i + 1).Text = ",") Then Kaigyo(cur.Indent)
+                Else
+                    Dim ind As Integer = If(blnBreak OrElse cur Is Nothing, pend, cur.Indent)
+                    cur = New SqlLine With {.Indent = ind, .Sect = "--", .Blk = blk, .Comment = t.Text}
+                    lines.Add(cur)
+                    Kaigyo(ind)
+                End If
+                Continue For
+            End If
+
+            If skip > 0 Then
+                '複数語の予約語の続き
+                AddTok(i)
+                skip -= 1
+                If skip = 0 AndAlso atoPend >= 0 Then Kaigyo(atoPend)
+                Continue For
+            End If
+
+            If t.Text = "(" Then
+                Dim kind As Integer = 0
+                Dim strNext As String = If(i + 1 < tk.Count, tk(i + 1).Text.ToUpper, "")
+                Dim idx As Integer = If(iPrev >= 0, fncTokusyu01(x, tk(iPrev), strNext), -1)
+                Dim blnSubQuery As Boolean = (strNext = "SELECT" OrElse strNext = "WITH")
+                If ctx = 2 Then
+                    kind = 2
+                ElseIf blnSubQuery Then
+                    kind = 3
+                ElseIf idx >= 0 Then
+                    kind = If(CInt(x._Tokusyu02(idx)) = 1, 2, 1)
+                ElseIf ctx = 3 AndAlso tokusyu03.Contains(sect) Then
+                    kind = 3
+                    listOf(nBlk + 1) = sect
+                ElseIf ctx <> 1 AndAlso B(38) = "1" AndAlso (B(39) = "1" OrElse strNext = "(" OrElse iPrev >= 0 AndAlso tk(iPrev).Text = "(") Then
+                    kind = 3
+                End If
+                AddTok(i)
+                If kind = 3 Then
+                    stk.Add(New SqlKakko With {.Kind = 3, .OpenIndent = cur.Indent, .Base = base, .Sect = sect, .Blk = blk})
+                    'サブクエリは1段下げた位置から、一覧・式は括弧の行から
+                    base = cur.Indent + If(blnSubQuery, Lvl(kakkoAto), 0)
+                    sect = ""
+                    nBlk += 1
+                    blk = nBlk
+                    Kaigyo(cur.Indent + Lvl(kakkoAto))
+                Else
+                    stk.Add(New SqlKakko With {.Kind = kind})
+                End If
+                Continue For
+            End If
+            If t.Text = ")" AndAlso stk.Count > 0 Then
+                Dim p As SqlKakko = stk(stk.Count - 1)
+                stk.RemoveAt(stk.Count - 1)
+                If p.Kind = 3 Then
+                    base = p.Base
+                    sect = p.Sect
+                    blk = p.Blk
+                    Kaigyo(p.OpenIndent + Lvl(kakkoMae))
+                End If
+                AddTok(i)
+                Continue For
+            End If
+
+            If ctx = 1 OrElse ctx = 2 OrElse t.Kind = "S"c OrElse t.Kind = "Q"c OrElse t.Kind = "O"c Then
+                AddTok(i)
+                Continue For
+            End If
+
+            '予約語 (関数名は除く)
+            Dim mae As Object = fncKeyMatch(tblMae, tk, i)
+            Dim ato As Object = fncKeyMatch(tblAto, tk, i)
+            Dim u As String = t.Text.ToUpper
+            If i + 1 < tk.Count AndAlso tk(i + 1).Text = "(" AndAlso fncTokusyu01(x, t, If(i + 2 < tk.Count, tk(i + 2).Text.ToUpper, "")) >= 0 Then
+                mae = Nothing
+                ato = Nothing
+            End If
+            If u = "BETWEEN" Then blnBetween = True
+            If u = "AND" AndAlso blnBetween Then
+                blnBetween = False
+                mae = Nothing
+                ato = Nothing
+            End If
+            If u = "," AndAlso ctx = 0 Then ato = Nothing
+            Dim nWd As Integer = 1
+            Dim strKey As String = u
+            For Each p In {mae, ato}
+                If p IsNot Nothing Then
+                    Dim wds() As String = CType(p, KeyValuePair(Of String(), Integer)).Key.Where(Function(w) Not ",;".Contains(w) OrElse w.Length > 1).ToArray
+                    If wds.Length > nWd Then
+                        nWd = wds.Length
+                        strKey = String.Join(" ", wds)
+                    End If
+                End If
+            Next
+            If strKey.EndsWith(" JOIN") Then strKey = "JOIN"
+            If u = "SELECT" AndAlso iPrev >= 0 AndAlso tk(iPrev).Text = ")" AndAlso ctx = 3 AndAlso cur IsNot Nothing Then
+                'WITH の後の SELECT
+                Kaigyo(base)
+            ElseIf u = "ON" AndAlso B(37) = "1" AndAlso cur IsNot Nothing Then
+                Kaigyo(cur.Indent)
+            ElseIf mae IsNot Nothing AndAlso cur IsNot Nothing Then
+                Kaigyo(base + Lvl(CType(mae, KeyValuePair(Of String(), Integer)).Value))
+            End If
+            If (mae IsNot Nothing OrElse ato IsNot Nothing) AndAlso Not {"AND", "OR", "THEN", "ELSE", "WHEN", "END", ",", ";"}.Contains(strKey) Then
+                sect = strKey
+            End If
+            If u = ";" Then sect = ""
+            For Each e In tokusyu03
+                If i + 1 < tk.Count AndAlso (u & " " & tk(i + 1).Text.ToUpper).StartsWith(e) AndAlso e.StartsWith(u) Then sect = e
+            Next
+            AddTok(i)
+            atoPend = -1
+            If ato IsNot Nothing Then
+                Dim w As Integer = CType(ato, KeyValuePair(Of String(), Integer)).Value
+                If noKaigyo.ContainsKey(strKey) AndAlso (B(36) = "1" OrElse B(noKaigyo(strKey)) = "1") Then
+                    '改行しない。b(34) 予約語を右寄せ
+                    If B(34) = "1" AndAlso unit >= 6 AndAlso B(9) <> "1" AndAlso cur.Text = txt(i) AndAlso nWd = 1 AndAlso LenB(strKey) + 1 <= Lvl(w) Then
+                        cur.Indent = base + Lvl(w) - LenB(strKey) - 1
+                    End If
+                Else
+                    atoPend = base + Lvl(w)
+                    If strKey = "ON" AndAlso B(53) = "1" Then atoPend += CInt(Val(B(54))) * unit
+                    If u = "," Then cur.CommaEnd = True
+                End If
+            End If
+            skip = nWd - 1
+            If skip = 0 AndAlso atoPend >= 0 Then Kaigyo(atoPend)
+        Next
+
+        Return fncSeikeiKansei(lines, x, listOf, keyWords, unit)
+    End Function
+
+    ''' <summary>
+    ''' Index of the Tokusyu01 entry that makes the "(" after word prev a call, or -1.
+    ''' </summary>
+    Private Function fncTokusyu01(x As XML, prev As SqlToken, strNext As String) As Integer
+        If prev.Kind <> "W"c AndAlso prev.Text <> "(" Then Return -1
+        Dim u As String = If(prev.Kind = "W"c, prev.Text.ToUpper, "")
+        Dim cands() As String = {" " & u & "(" & strNext, " " & u & " (" & strNext, "(" & strNext}
+        For i As Integer = 0 To x._TokusyuCount01
+            Dim e As String = x._Tokusyu01(i)
+            If e = "" OrElse e = "(" Then Continue For
+            For Each c In cands
+                If c.StartsWith(e) AndAlso (u <> "" OrElse c = cands(2)) Then Return i
+            Next
+        Next
+        Return -1
+    End Function
+
+    ''' <summary>
+    ''' Position in s of the first of words outside literals and parentheses, or -1.
+    ''' </summary>
+    Private Function fncTopPos(s As String, words() As String) As Integer
+        Dim depth As Integer = 0
+        Dim q As Char = Nothing
+        For i As Integer = 0 To s.Length - 1
+            Dim c As Char = s(i)
+            If q <> Nothing Then
+                If c = q Then q = Nothing
+            ElseIf c = "'"c OrElse c = """"c Then
+                q = c
+            ElseIf c = "("c Then
+                depth += 1
+            ElseIf c = ")"c Then
+                depth -= 1
+            ElseIf depth = 0 Then
+                For Each w In words
+                    If String.Compare(s, i, w, 0, w.Length, True) = 0 AndAlso
+                        Not (w = "=" AndAlso i > 0 AndAlso "<>!".IndexOf(s(i - 1)) >= 0) AndAlso
+                        Not ((w = "<" OrElse w = ">") AndAlso i + 1 < s.Length AndAlso "=>".IndexOf(s(i + 1)) >= 0) Then Return i
+                Next
+            End If
+        Next
+        Return -1
+    End Function
+
+    ''' <summary>
+    ''' Finishes the formatted lines: INSERT column comments, commas in front, alignments, long
+    ''' lines, the full-width mark, then the text with indents and comment column.
+    ''' </summary>
+    Private Function fncSeikeiKansei(lines As List(Of SqlLine), x As XML, listOf As Dictionary(Of Integer, String), keyWords As HashSet(Of String), unit As Integer) As String
+        Dim B As Func(Of Integer, String) = Function(i) x(Global.SQLConvert.XML.BIdx(i))
+        Dim Haba As Func(Of String, Integer) = Function(s) LenB(s.Replace(vbTab, Space(unit)))
+        lines.RemoveAll(Function(ln) ln.Text = "" AndAlso ln.Comment = "")
+
+        'b(14) INSERT：値の行に列名のコメント
+        If B(14) = "1" Then
+            Dim cols As New List(Of String)
+            Dim blkNow As Integer = -1
+            Dim n As Integer = 0
+            For Each ln In lines
+                If ln.Sect = "--" OrElse Not listOf.ContainsKey(ln.Blk) Then Continue For
+                If ln.Blk <> blkNow Then
+                    blkNow = ln.Blk
+                    n = 0
+                    If listOf(ln.Blk) = "INTO" Then cols.Clear()
+                End If
+                If listOf(ln.Blk) = "INTO" Then
+                    cols.Add(Trim(ln.Text.TrimEnd(","c)))
+                ElseIf listOf(ln.Blk) = "VALUES" AndAlso n < cols.Count AndAlso ln.Comment = "" Then
+                    ln.Comment = "-- " & cols(n)
+                End If
+                n += 1
+            Next
+        End If
+
+        'b(15) カンマを前に (b(23) 0:パターン1 1:パターン2)
+        If B(15) = "1" Then
+            For i As Integer = 0 To lines.Count - 2
+                If Not (lines(i).CommaEnd AndAlso lines(i).Text.EndsWith(",")) Then Continue For
+                Dim j As Integer = i + 1
+                While j < lines.Count - 1 AndAlso lines(j).Sect = "--"
+                    j += 1
+                End While
+                lines(i).Text = lines(i).Text.Substring(0, lines(i).Text.Length - 1)
+                If B(23) = "1" Then
+                    lines(j).Text = ", " & lines(j).Text
+                Else
+                    If lines(j).Indent > 0 Then lines(j).Indent -= 1
+                    lines(j).Text = "," & lines(j).Text
+                End If
+            Next
+        End If
+
+        '高さ揃え
+        Dim Soroe As Action(Of String(), Func(Of String, Integer), Integer) =
+            Sub(fam, fnd, cap)
+                Dim i As Integer = 0
+                While i < lines.Count
+                    If Not fam.Contains(lines(i).Sect) Then
+                        i += 1
+                        Continue While
+                    End If
+                    Dim j As Integer = i
+                    While j < lines.Count AndAlso lines(j).Blk = lines(i).Blk AndAlso (fam.Contains(lines(j).Sect) OrElse lines(j).Sect = "--")
+                        j += 1
+                    End While
+                    Dim pos As New Dictionary(Of Integer, Integer)
+                    For k As Integer = i To j - 1
+                        Dim p As Integer = If(lines(k).Sect = "--", -1, fnd(lines(k).Text))
+                        If p >= 0 Then pos(k) = p
+                    Next
+                    Dim mx As Integer = 0
+                    For Each k In pos.Keys
+                        mx = Math.Max(mx, lines(k).Indent + Haba(lines(k).Text.Substring(0, pos(k))))
+                    Next
+                    For Each k In pos.Keys
+                        Dim pad As Integer = mx - lines(k).Indent - Haba(lines(k).Text.Substring(0, pos(k)))
+                        If cap > 0 Then pad = Math.Min(pad, cap)
+                        lines(k).Text = lines(k).Text.Insert(pos(k), Space(pad))
+                    Next
+                    i = j
+                End While
+            End Sub
+        Dim Joken() As String = {"WHERE", "ON", "HAVING"}
+        If B(16) = "1" Then Soroe({"SELECT"}, Function(s) fncTopPos(s, {" AS "}), CInt(Val(B(55))))
+        If B(17) = "1" Then Soroe({"SET"}, Function(s) fncTopPos(s, {"="}), CInt(Val(B(56))))
+        If B(30) = "1" Then Soroe(Joken, Function(s) fncTopPos(s, {"<=", ">=", "<>", "!=", "=", "<", ">", " IS "}), CInt(Val(B(57))))
+        If B(31) = "1" AndAlso x._ANDFlg(0) = 1 Then
+            Soroe(Joken, Function(s) If(s.ToUpper.EndsWith(" AND") OrElse s.ToUpper.EndsWith(" OR"), s.TrimEnd.LastIndexOf(" "), -1), CInt(Val(B(58))))
+        End If
+        If B(35) = "1" Then
+            Soroe({"FROM", "JOIN"}, Function(s)
+                                        Dim m = System.Text.RegularExpressions.Regex.Match(s, "^([^\s(),]+)(\s+)[^\s(),]+")
+                                        If Not m.Success OrElse keyWords.Contains(m.Groups(1).Value.ToUpper) Then Return -1
+                                        Return m.Groups(2).Index
+                                    End Function, CInt(Val(B(59))))
+        End If
+
+        'b(40) 長い行は b(41) 桁の手前の空白で改行
+        Dim nMax As Integer = CInt(Val(B(41)))
+        If B(40) = "1" AndAlso nMax > 0 Then
+            For i As Integer = 0 To lines.Count - 1
+                Dim ln As SqlLine = lines(i)
+                If ln.Sect = "--" OrElse ln.Indent + Haba(ln.Text) <= nMax Then Continue For
+                Dim k As Integer = -1
+                Dim q As Char = Nothing
+                For p As Integer = 1 To ln.Text.Length - 1
+                    If q <> Nothing Then
+                        If ln.Text(p) = q Then q = Nothing
+                    ElseIf ln.Text(p) = "'"c OrElse ln.Text(p) = """"c Then
+                        q = ln.Text(p)
+                    ElseIf ln.Text(p) = " "c AndAlso ln.Indent + Haba(ln.Text.Substring(0, p)) < nMax Then
+                        k = p
+                    End If
+                Next
+                If k <= 0 OrElse Trim(ln.Text.Substring(0, k)) = "" Then Continue For
+                lines.Insert(i + 1, New SqlLine With {.Indent = ln.Indent + unit, .Text = ln.Text.Substring(k).Trim, .Comment = ln.Comment, .Sect = ln.Sect, .Blk = ln.Blk})
+                ln.Text = ln.Text.Substring(0, k).TrimEnd
+                ln.Comment = ""
+            Next
+        End If
+
+        'b(24) 全角文字のある行に b(25) を付加
+        If B(24) = "1" AndAlso B(25) <> "" Then
+            For Each ln In lines
+                If LenB(ln.Text & ln.Comment) <> Len(ln.Text & ln.Comment) AndAlso Not ln.Comment.Contains(B(25)) Then
+                    ln.Comment = Trim(ln.Comment & " " & B(25))
+                End If
+            Next
+        End If
+
+        Dim col As Integer = CInt(Val(B(10)))
+        Dim rows As New List(Of String)
+        For Each ln In lines
+            Dim s As String = If(B(9) = "1", New String(vbTab, ln.Indent \ unit) & Space(ln.Indent Mod unit), Space(ln.Indent)) & ln.Text
+            If ln.Comment <> "" Then
+                If ln.Text = "" Then
+                    s &= ln.Comment
+                ElseIf B(18) = "2" AndAlso Haba(s) < col - 1 Then
+                    s &= Space(col - 1 - Haba(s)) & ln.Comment
+                Else
+                    s &= " " & ln.Comment
+                End If
+            End If
+            rows.Add(s.TrimEnd)
+        Next
+        Return String.Join(vbCrLf, rows)
+    End Function
+#End Region
 End Class
