@@ -983,19 +983,47 @@ Public Class SQLConvert
         Mail.Setting = XML._SettingALL
         Mail.Show()
     End Sub
+    ''' <summary>
+    ''' Puts fnc of the clipboard text back on the clipboard; a clipboard without text is left alone.
+    ''' </summary>
+    Private Sub ClipHenkan(fnc As Func(Of String, String))
+        If Not Clipboard.ContainsText() Then Exit Sub
+        Dim strKekka As String = fnc(Clipboard.GetText())
+        If strKekka <> "" Then Clipboard.SetText(strKekka)
+    End Sub
+
+    ''' <summary>
+    ''' 文字付加: ctmsAddStrSel 0 formats the SQL first (as SQL整形), 1 only adds the strings.
+    ''' </summary>
+    Private Sub MojiFuka(fnc As Func(Of String, String))
+        ClipHenkan(Function(strText)
+                       If ctmsAddStrSel.SelectedIndex = 0 Then
+                           If XML(Global.SQLConvert.XML.BIdx(29)) = "1" Then strText = fncDbl(strText)
+                           strText = SqlSeikei(strText, XML, False)
+                       End If
+                       Return fnc(strText)
+                   End Function)
+    End Sub
+
     Private Sub CtmsAppend_Click(sender As Object, e As EventArgs)
+        MojiFuka(Function(strText) Append(strText))
     End Sub
 
     Private Sub ctmsStrSql01_Click(sender As Object, e As EventArgs)
+        MojiFuka(Function(strText) strSql(strText))
     End Sub
 
     Private Sub ctmsStrSql02_Click(sender As Object, e As EventArgs)
+        MojiFuka(Function(strText) strSql2(strText))
     End Sub
 
     Private Sub ctmsStrSql03_Click(sender As Object, e As EventArgs)
+        MojiFuka(Function(strText) strSql3(strText))
     End Sub
 
     Private Sub ctmsStrSql05_Click(sender As Object, e As EventArgs)
+        '文字列は ctmsStrSql05 のテンプレート
+        MojiFuka(Function(strText) strSql4(strText))
     End Sub
 
     Private Sub ctmsStartConvert_Click(sender As Object, e As EventArgs)
@@ -1008,33 +1036,47 @@ Public Class SQLConvert
     End Sub
 
     Private Sub ctmsTestData_Click(sender As Object, e As EventArgs)
+        ClipHenkan(Function(strText) Test(strText))
     End Sub
 
     Private Sub ctmsPg_Click(sender As Object, e As EventArgs)
+        ClipHenkan(Function(strText) Pg(strText, XML(Global.SQLConvert.XML.BIdx(15))))
     End Sub
 
     Private Sub ctmsToUpper_Click(sender As Object, e As EventArgs)
+        ClipHenkan(Function(strText) StrConv(strText, VbStrConv.Uppercase, &H411))
     End Sub
 
     Private Sub ctmsToLower_Click(sender As Object, e As EventArgs)
+        ClipHenkan(Function(strText) StrConv(strText, VbStrConv.Lowercase, &H411))
     End Sub
 
     Private Sub ctmsHanZen_Click(sender As Object, e As EventArgs)
+        ClipHenkan(Function(strText) StrConv(strText, VbStrConv.Wide, &H411))
     End Sub
 
     Private Sub ctmsZenHan_Click(sender As Object, e As EventArgs)
+        ClipHenkan(Function(strText) StrConv(strText, VbStrConv.Narrow, &H411))
     End Sub
 
     Private Sub ctmsSento_Click(sender As Object, e As EventArgs)
+        ClipHenkan(Function(strText) StrConv(strText, VbStrConv.ProperCase, &H411))
     End Sub
 
     Private Sub ctmsHiragana_Click(sender As Object, e As EventArgs)
+        ClipHenkan(Function(strText) StrConv(strText, VbStrConv.Hiragana, &H411))
     End Sub
 
     Private Sub ctmsKatakana_Click(sender As Object, e As EventArgs)
+        ClipHenkan(Function(strText) StrConv(strText, VbStrConv.Katakana, &H411))
     End Sub
 
     Private Sub ctmsTxtToTxt_Click(sender As Object, e As EventArgs)
+        '検索文字が空・入力前は何もしない。\n は改行、\t はタブ
+        If ctmsTxt01.Text = "" OrElse ctmsTxt01.Text = "検索する文字列" Then Exit Sub
+        Dim Esc As Func(Of String, String) = Function(str) str.Replace("\n", vbCrLf).Replace("\t", vbTab)
+        Dim strAto As String = If(ctmsTxt02.Text = "置換後の文字列", "", ctmsTxt02.Text)
+        ClipHenkan(Function(strText) strText.Replace(Esc(ctmsTxt01.Text), Esc(strAto)))
     End Sub
 
     Private Sub ctmsStartIchigyo_Click(sender As Object, e As EventArgs)
