@@ -1033,6 +1033,28 @@ Public Class SQLConvert
     End Sub
 
     Private Sub ctmsOption_Click(sender As Object, e As EventArgs)
+        Dim frm As New Setting
+        ReDim frm.b(60)
+        ReDim frm.chkVisible(21)
+        For i As Integer = 0 To 60
+            frm.b(i) = If(Global.SQLConvert.XML.BIdx(i) >= 0, XML(Global.SQLConvert.XML.BIdx(i)), "")
+        Next
+        For i As Integer = 0 To 21
+            frm.chkVisible(i) = XML(Global.SQLConvert.XML.VisibleIdx(i))
+        Next
+        frm.StrSql05Text = XML(9)
+        frm.SqltypeSelectedIndex = CInt(XML(12))
+        frm.AddStrSelSelectedIndex = CInt(XML(13))
+        frm.StrSql04Text = XML(14)
+        frm.PgHensuText = XML(15)
+        frm.PgHukaMojiText = XML(16)
+        'OK の時だけ反映 (透明度とショートカットキーは保存して再起動後)
+        If frm.ShowDialog(Me) = DialogResult.OK Then
+            frm.XMLSetting(XML)
+            XML.Init(frm.SqltypeSelectedIndex)
+            SettingSet()
+        End If
+        frm.Dispose()
     End Sub
 
     Private Sub ctmsTestData_Click(sender As Object, e As EventArgs)

@@ -7,7 +7,7 @@ Partial Public Class Setting
     ''' This fills every control from fixed positions in b and chkVisible. b needs at least 61
     ''' entries (up to b(60)) and chkVisible at least 22, or the index lookups fail.
     ''' </summary>
-    Private Sub Setting_Load(sender As Object, e As EventArgs)
+    Private Sub Setting_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         ' The saved index must be within the combo box's item count, or the assignment throws.
         cmbAddStrSel.SelectedIndex = AddStrSelSelectedIndex

@@ -10,6 +10,16 @@ Partial Public Class Setting
     ''' written back if the dialog is closed any other way.
     ''' </summary>
     Private Sub btnOK_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnOK.Click
+        BSet()
+        ' Callers tell OK apart from No, which is what cancel returns.
+        Me.DialogResult = DialogResult.OK
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Copies every control into b, chkVisible and the text fields (OK, 保存 and the preview).
+    ''' </summary>
+    Private Sub BSet()
 
         ' The index in b is the slot the rest of the program reads, so each control must keep its
         ' index when controls are added or moved.
@@ -156,10 +166,6 @@ Partial Public Class Setting
         End If
 
         b(60) = IIf(chkYoyakuKaigyo11.Checked, "1", "0")
-
-        ' Callers tell OK apart from No, which is what cancel returns.
-        Me.DialogResult = DialogResult.OK
-        Me.Close()
     End Sub
 
     Private Sub btnCansel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCansel.Click
@@ -318,7 +324,13 @@ Partial Public Class Setting
     End Sub
 
     Private Sub Omake()
+        ' Every tenth click on a label shows a mark in Label51; clicking it toggles おまけ.
+        intClickCnt += 1
+        If intClickCnt Mod 10 = 0 Then Label51.Text = "？"
+    End Sub
 
+    Private Sub Label51_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label51.Click
+        Omake()
     End Sub
 
     Private Sub Label95_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label95.Click
@@ -876,12 +888,63 @@ Partial Public Class Setting
         ImageClr()
     End Sub
 
+    ''' <summary>
+    ''' Writes every dialog value into xmlData at its Setting.xml index (all 88 entries).
+    ''' </summary>
     Public Sub XMLSetting(xmlData As XML)
+        BSet()
+        For i As Integer = 0 To UBound(b)
+            If XML.BIdx(i) >= 0 Then xmlData(XML.BIdx(i)) = b(i)
+        Next
+        For i As Integer = 0 To UBound(chkVisible)
+            xmlData(XML.VisibleIdx(i)) = chkVisible(i)
+        Next
+        xmlData(9) = StrSql05Text
+        xmlData(12) = SqltypeSelectedIndex.ToString
+        xmlData(13) = AddStrSelSelectedIndex.ToString
+        xmlData(14) = StrSql04Text
+        xmlData(15) = PgHensuText
+        xmlData(16) = PgHukaMojiText
     End Sub
 
+    ''' <summary>
+    ''' Puts the sample statement of the preview into txtImage.
+    ''' </summary>
     Private Sub ImageClr()
+        txtImage.Text = "select a.id, a.nm as name, count(*) cnt, sum(b.total * 2) as total " &
+            "from users a inner join orders b on a.id = b.user_id " &
+            "where a.flag = '1' and (b.total >= 100 or b.kind = 'X') " &
+            "and a.id in (select c.id from members c where c.nm like 'A%') " &
+            "group by a.id, a.nm order by a.id -- 全角のコメント"
     End Sub
 
+    ''' <summary>
+    ''' Formats the preview with the values now in the dialog, as SQL整形 does.
+    ''' </summary>
     Private Sub ImageShow()
+        ' txtImage stays empty until Setting_Load has filled every control.
+        If txtImage.Text = "" Then Exit Sub
+        Try
+            Dim xmlData As New XML
+            xmlData.Load()
+            XMLSetting(xmlData)
+            xmlData.Init(cmbSqltype.SelectedIndex)
+            txtImage.Text = CType(Owner, SQLConvert).SqlSeikei(txtImage.Text, xmlData, False)
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub btnImageShow_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnImageShow.Click
+        ImageShow()
+    End Sub
+
+    ''' <summary>
+    ''' Ctrl+A selects the whole preview.
+    ''' </summary>
+    Private Sub txtImage_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtImage.KeyDown
+        If e.Control AndAlso e.KeyCode = Keys.A Then
+            txtImage.SelectAll()
+            e.SuppressKeyPress = True
+        End If
     End Sub
 End Class

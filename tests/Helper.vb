@@ -1,4 +1,6 @@
 Imports System.IO
+Imports System.Linq
+Imports System.Collections.Generic
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -35,3 +37,42 @@ Module Helper
         Return If(Clipboard.ContainsText(), Clipboard.GetText(), Nothing)
     End Function
 End Module
+
+''' <summary>
+''' Runs steps one after another, each on its own timer, while a modal dialog (ShowDialog, MsgBox)
+''' is open. A failed step closes the modal dialogs so that the test can end.
+''' </summary>
+Public Class ModalSteps
+    Public Failure As Exception
+
+    Public Sub New(ParamArray steps() As Action)
+        For k As Integer = 0 To UBound(steps)
+            Dim stp = steps(k)
+            Dim tim As New Timer With {.Interval = 300 * (k + 1)}
+            AddHandler tim.Tick, Sub()
+                                     tim.Stop()
+                                     If Failure IsNot Nothing Then Exit Sub
+                                     Try
+                                         stp()
+                                     Catch ex As Exception
+                                         Failure = ex
+                                         For Each frm In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Modal).ToList
+                                             frm.Close()
+                                         Next
+                                     End Try
+                                 End Sub
+            tim.Start()
+        Next
+    End Sub
+
+    Public Shared Function OpenForm(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T).LastOrDefault()
+    End Function
+
+    ''' <summary>Closes the message box with the given caption.</summary>
+    Public Shared Sub CloseBox(caption As String)
+        Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.Text = caption)
+        If box Is Nothing Then Throw New InvalidOperationException("no box " & caption)
+        box.Close()
+    End Sub
+End Class
