@@ -65,7 +65,8 @@ Public Class Mail
             AddHandler sc.SendCompleted, New SendCompletedEventHandler(AddressOf sc_SendCompleted)
         End If
 
-        sc.Host = "smtp.gmail.com"
+        ' The host comes from the application setting SmtpHost (SQLConvert.exe.config).
+        sc.Host = My.Settings.SmtpHost
         sc.Port = 587
         sc.DeliveryMethod = SmtpDeliveryMethod.Network
         sc.EnableSsl = True

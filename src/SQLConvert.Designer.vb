@@ -55,6 +55,7 @@ Partial Class SQLConvert
         Me.ctmsBou04 = New System.Windows.Forms.ToolStripSeparator()
         Me.ctmsTask = New System.Windows.Forms.ToolStripMenuItem()
         Me.ctmsOption = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ctmsSakusha = New System.Windows.Forms.ToolStripMenuItem()
         Me.ctmsEnd = New System.Windows.Forms.ToolStripMenuItem()
         Me.Tlt = New System.Windows.Forms.ToolTip(Me.components)
         Me.Nfi = New System.Windows.Forms.NotifyIcon(Me.components)
@@ -76,7 +77,7 @@ Partial Class SQLConvert
         'Ctms
         '
         Me.Ctms.AccessibleDescription = ""
-        Me.Ctms.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ctmsAddStrSel, Me.ctmsAppend, Me.ctmsStrSql01, Me.ctmsStrSql02, Me.ctmsStrSql03, Me.ctmsStrSql04, Me.ctmsStrSql05, Me.ctmsBou01, Me.ctmsTestData, Me.ctmsPg, Me.ctmsPgHensu, Me.ctmsPgHukaMoji, Me.ctmsBou02, Me.ctmsStrConvert, Me.ctmsBou03, Me.ctmsSqltype, Me.ctmsStartConvert, Me.ctmsStartIchigyo, Me.ctmsBou04, Me.ctmsTask, Me.ctmsOption, Me.ctmsEnd})
+        Me.Ctms.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ctmsAddStrSel, Me.ctmsAppend, Me.ctmsStrSql01, Me.ctmsStrSql02, Me.ctmsStrSql03, Me.ctmsStrSql04, Me.ctmsStrSql05, Me.ctmsBou01, Me.ctmsTestData, Me.ctmsPg, Me.ctmsPgHensu, Me.ctmsPgHukaMoji, Me.ctmsBou02, Me.ctmsStrConvert, Me.ctmsBou03, Me.ctmsSqltype, Me.ctmsStartConvert, Me.ctmsStartIchigyo, Me.ctmsBou04, Me.ctmsTask, Me.ctmsOption, Me.ctmsSakusha, Me.ctmsEnd})
         Me.Ctms.Name = "Ctms"
         Me.Ctms.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
         Me.Ctms.ShowImageMargin = False
@@ -295,6 +296,12 @@ Partial Class SQLConvert
         Me.ctmsOption.Size = New System.Drawing.Size(195, 22)
         Me.ctmsOption.Text = "オプション(&T)..."
         '
+        'ctmsSakusha
+        '
+        Me.ctmsSakusha.Name = "ctmsSakusha"
+        Me.ctmsSakusha.Size = New System.Drawing.Size(195, 22)
+        Me.ctmsSakusha.Text = "作者へ要望・不具合を報告"
+        '
         'ctmsEnd
         '
         Me.ctmsEnd.Name = "ctmsEnd"
@@ -370,4 +377,5 @@ Partial Class SQLConvert
     Friend WithEvents ctmsTxt02 As ToolStripTextBox
     Friend WithEvents TimOK As Timer
     Friend WithEvents ctmsStartIchigyo As ToolStripMenuItem
+    Friend WithEvents ctmsSakusha As ToolStripMenuItem
 End Class

@@ -59,6 +59,7 @@ Public Class SQLConvert
         AddHandler ctmsKatakana.Click, AddressOf ctmsKatakana_Click
         AddHandler ctmsTxtToTxt.Click, AddressOf ctmsTxtToTxt_Click
         AddHandler ctmsStartIchigyo.Click, AddressOf ctmsStartIchigyo_Click
+        AddHandler ctmsSakusha.Click, AddressOf ctmsSakusha_Click
     End Sub
 
     Private Sub SQLConvert_Load(sender As Object, e As EventArgs)
