@@ -20,8 +20,9 @@ def make_context(outdir):
     cert = os.path.join(outdir, "cert.pem")
     key = os.path.join(outdir, "key.pem")
     if not os.path.exists(cert):
+        # a subject of its own, so that cert-sync does not take it for an older one
         subprocess.run(["openssl", "req", "-x509", "-newkey", "rsa:2048", "-nodes", "-days", "30",
-                        "-keyout", key, "-out", cert, "-subj", "/CN=localhost",
+                        "-keyout", key, "-out", cert, "-subj", "/CN=localhost/O=stand-in %s" % os.urandom(4).hex(),
                         "-addext", "subjectAltName=DNS:localhost,IP:127.0.0.1"],
                        check=True, capture_output=True)
         subprocess.run(["cert-sync", "--user", cert], check=True, capture_output=True)
