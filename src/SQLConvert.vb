@@ -1574,7 +1574,7 @@ Public Class SQLConvert
                 For Each w In words
                     If String.Compare(s, i, w, 0, w.Length, True) = 0 AndAlso
                         Not (w = "=" AndAlso i > 0 AndAlso "<>!".IndexOf(s(i - 1)) >= 0) AndAlso
-                        Not ((w = "<" OrElse w = ">") AndAlso i + 1 < s.Length AndAlso "=>".IndexOf(s(i + 1)) >= 0) Then Return i
+                        Not ((w = "<" OrElse w = ">") AndAlso i + 1 < s.Length AndAlso "=>".IndexOf(s(i + 1)) >= 0) Then Return i + w.Length - w.TrimStart.Length
                 Next
             End If
         Next
