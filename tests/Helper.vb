@@ -76,3 +76,19 @@ Public Class ModalSteps
         box.Close()
     End Sub
 End Class
+
+''' <summary>The main form started on default settings for each test, closed after it.</summary>
+Public MustInherit Class MainFormTest
+    Implements IDisposable
+
+    Protected ReadOnly f As Global.SQLConvert.SQLConvert
+
+    Public Sub New()
+        WriteSetting()
+        f = StartForm()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        f.Close()
+    End Sub
+End Class

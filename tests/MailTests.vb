@@ -48,6 +48,7 @@ Public Class MailTests
             Assert.Contains("    <string>実行</string>", body)
         Finally
             server.Kill()
+            If Directory.Exists(outdir) Then Directory.Delete(outdir, True)
             If f IsNot Nothing Then f.Close()
         End Try
     End Sub

@@ -2,18 +2,7 @@ Imports System.Windows.Forms
 
 ''' <summary>The context-menu clipboard tools, clicked as the program wires them.</summary>
 Public Class MenuTests
-    Implements IDisposable
-
-    Private ReadOnly f As Global.SQLConvert.SQLConvert
-
-    Public Sub New()
-        WriteSetting()
-        f = StartForm()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        f.Close()
-    End Sub
+    Inherits MainFormTest
 
     Private Const InsertTemplate As String = "INSERT INTO [dbo].[users]" & vbCrLf &
         "           ([id]" & vbCrLf & "           ,[nm]" & vbCrLf & "           ,[born])" & vbCrLf &

@@ -2,18 +2,7 @@ Imports System.Windows.Forms
 
 ''' <summary>オプション: the dialog opened from the menu, as a user works it.</summary>
 Public Class OptionTests
-    Implements IDisposable
-
-    Private ReadOnly f As Global.SQLConvert.SQLConvert
-
-    Public Sub New()
-        WriteSetting()
-        f = StartForm()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        f.Close()
-    End Sub
+    Inherits MainFormTest
 
     Private Function Dlg() As Global.SQLConvert.Setting
         Return ModalSteps.OpenForm(Of Global.SQLConvert.Setting)()

@@ -2,18 +2,7 @@ Imports System.Windows.Forms
 
 ''' <summary>SQL整形 and SQL一行 through Start, as the button, the menu and the shortcut run it.</summary>
 Public Class SeikeiTests
-    Implements IDisposable
-
-    Private ReadOnly f As Global.SQLConvert.SQLConvert
-
-    Public Sub New()
-        WriteSetting()
-        f = StartForm()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        f.Close()
-    End Sub
+    Inherits MainFormTest
 
     Private Const Rei As String = "select a.id, a.nm as n, count(*) cnt -- rows" & vbCrLf &
         "from users a where a.flag = '1' and b.total > 100 group by a.id, a.nm order by a.id"
