@@ -75,9 +75,9 @@ Public Class SQLConvert
         SettingSet()
         Me.Opacity = CInt(XML(6)) / 100
         'ショートカットキー (Ctrl + b(27))
-        If XML(XML.BIdx(26)) = "1" AndAlso XML(XML.BIdx(27)) <> "" Then
+        If XML(Global.SQLConvert.XML.BIdx(26)) = "1" AndAlso XML(Global.SQLConvert.XML.BIdx(27)) <> "" Then
             hotkeyID = GlobalAddAtom("SQLConvert" & Me.Handle.ToString)
-            RegisterHotKey(Me.Handle, hotkeyID, MOD_CONTROL, CType(Asc(XML(XML.BIdx(27)).ToUpper), Keys))
+            RegisterHotKey(Me.Handle, hotkeyID, MOD_CONTROL, CType(Asc(XML(Global.SQLConvert.XML.BIdx(27)).ToUpper), Keys))
         End If
     End Sub
 
@@ -89,7 +89,7 @@ Public Class SQLConvert
         Me.Location = New Point(CInt(XML(7)), CInt(XML(8)))
         btnStart.Size = New Size(CInt(XML(2)), CInt(XML(3)))
         btnStart.Location = New Point(CInt(XML(5)), CInt(XML(4)))
-        btnStart.Text = XML(XML.BIdx(19))
+        btnStart.Text = XML(Global.SQLConvert.XML.BIdx(19))
         ctmsStrSql05.Text = XML(9)
         ctmsAddStrSel.SelectedIndex = CInt(XML(13))
         ctmsStrSql04.Text = XML(14)
@@ -100,7 +100,7 @@ Public Class SQLConvert
             ctmsBou01, ctmsTestData, ctmsPg, ctmsPgHensu, ctmsPgHukaMoji, ctmsBou03, ctmsSqltype, ctmsStartConvert, ctmsBou04,
             ctmsTask, ctmsOption, ctmsEnd, ctmsBou02, ctmsStrConvert, ctmsStartIchigyo}
         For i As Integer = 0 To UBound(items)
-            items(i).Visible = (XML(XML.VisibleIdx(i)) = "1")
+            items(i).Visible = (XML(Global.SQLConvert.XML.VisibleIdx(i)) = "1")
         Next
     End Sub
 
@@ -1066,32 +1066,39 @@ Public Class SQLConvert
         ClipHenkan(Function(strText) Pg(strText, XML(Global.SQLConvert.XML.BIdx(15))))
     End Sub
 
+    ''' <summary>
+    ''' 文字変換: StrConv of the clipboard text with the Japanese locale (half/full width, kana).
+    ''' </summary>
+    Private Sub MojiHenkan(mode As VbStrConv)
+        ClipHenkan(Function(strText) StrConv(strText, mode, &H411))
+    End Sub
+
     Private Sub ctmsToUpper_Click(sender As Object, e As EventArgs)
-        ClipHenkan(Function(strText) StrConv(strText, VbStrConv.Uppercase, &H411))
+        MojiHenkan(VbStrConv.Uppercase)
     End Sub
 
     Private Sub ctmsToLower_Click(sender As Object, e As EventArgs)
-        ClipHenkan(Function(strText) StrConv(strText, VbStrConv.Lowercase, &H411))
+        MojiHenkan(VbStrConv.Lowercase)
     End Sub
 
     Private Sub ctmsHanZen_Click(sender As Object, e As EventArgs)
-        ClipHenkan(Function(strText) StrConv(strText, VbStrConv.Wide, &H411))
+        MojiHenkan(VbStrConv.Wide)
     End Sub
 
     Private Sub ctmsZenHan_Click(sender As Object, e As EventArgs)
-        ClipHenkan(Function(strText) StrConv(strText, VbStrConv.Narrow, &H411))
+        MojiHenkan(VbStrConv.Narrow)
     End Sub
 
     Private Sub ctmsSento_Click(sender As Object, e As EventArgs)
-        ClipHenkan(Function(strText) StrConv(strText, VbStrConv.ProperCase, &H411))
+        MojiHenkan(VbStrConv.ProperCase)
     End Sub
 
     Private Sub ctmsHiragana_Click(sender As Object, e As EventArgs)
-        ClipHenkan(Function(strText) StrConv(strText, VbStrConv.Hiragana, &H411))
+        MojiHenkan(VbStrConv.Hiragana)
     End Sub
 
     Private Sub ctmsKatakana_Click(sender As Object, e As EventArgs)
-        ClipHenkan(Function(strText) StrConv(strText, VbStrConv.Katakana, &H411))
+        MojiHenkan(VbStrConv.Katakana)
     End Sub
 
     Private Sub ctmsTxtToTxt_Click(sender As Object, e As EventArgs)
