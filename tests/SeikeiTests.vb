@@ -32,13 +32,18 @@ Public Class SeikeiTests
         Assert.Equal("実行", f.btnStart.Text)
         ' the menu item and the shortcut give the same
         Assert.Equal(expected, Clip(Rei, Sub() f.ctmsStartConvert.PerformClick()))
-        Dim wm = Message.Create(f.Handle, &H312, New IntPtr(HotkeyId()), IntPtr.Zero)
-        Assert.Equal(expected, Clip(Rei, Sub() GetType(Form).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {wm})))
+        Assert.Equal(expected, Clip(Rei, AddressOf PressShortcut))
     End Sub
 
-    Private Function HotkeyId() As Integer
-        Return CInt(GetType(Global.SQLConvert.SQLConvert).GetField("hotkeyID", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
-    End Function
+    ''' <summary>Ctrl+Q pressed through the X server; waits until the clipboard has changed.</summary>
+    Private Sub PressShortcut()
+        Process.Start(New Diagnostics.ProcessStartInfo("xdotool", "key ctrl+q") With {.UseShellExecute = False}).WaitForExit()
+        Dim limit = Now.AddSeconds(10)
+        Do While Clipboard.GetText() = Rei AndAlso Now < limit
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+    End Sub
 
     <Fact>
     Public Sub IchigyoJoinsToOneLine()
