@@ -112,4 +112,9 @@ Public Class Mail
         Me.Close()
     End Sub
 
+    'フォームを閉じた時にSmtpClientを破棄する
+    Private Sub Mail_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        If sc IsNot Nothing Then sc.Dispose()
+    End Sub
+
 End Class

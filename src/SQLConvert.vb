@@ -85,10 +85,11 @@ Public Class SQLConvert
     ''' Applies the settings in XML to the window, the button and the menu items.
     ''' </summary>
     Public Sub SettingSet()
-        Me.Size = New Size(CInt(XML(0)), CInt(XML(1)))
-        Me.Location = New Point(CInt(XML(7)), CInt(XML(8)))
-        btnStart.Size = New Size(CInt(XML(2)), CInt(XML(3)))
-        btnStart.Location = New Point(CInt(XML(5)), CInt(XML(4)))
+        '空欄のボックスは 0
+        Me.Size = New Size(CInt(Val(XML(0))), CInt(Val(XML(1))))
+        Me.Location = New Point(CInt(Val(XML(7))), CInt(Val(XML(8))))
+        btnStart.Size = New Size(CInt(Val(XML(2))), CInt(Val(XML(3))))
+        btnStart.Location = New Point(CInt(Val(XML(5))), CInt(Val(XML(4))))
         btnStart.Text = XML(Global.SQLConvert.XML.BIdx(19))
         ctmsStrSql05.Text = XML(9)
         ctmsAddStrSel.SelectedIndex = CInt(XML(13))
@@ -651,8 +652,8 @@ Public Class SQLConvert
                         If InStr(Query(i), " WHERE ") <> 0 Then
                             Query(i) = Replace(Query(i), "<検索条件,,>", "")
                         End If
-                        If InStr(Query(i), "GO") <> 0 Then
-                            Query(i) = Replace(Query(i), "GO", "")
+                        If Trim(Query(i)) = "GO" Then
+                            Query(i) = ""
                         End If
                         pasteText = pasteText & vbCrLf & Query(i)
                         If InStr(Query(i), " WHERE ") <> 0 Then
@@ -736,8 +737,8 @@ Public Class SQLConvert
                         If InStr(Query(i), " WHERE ") <> 0 Then
                             Query(i) = Replace(Query(i), "<検索条件,,>", "")
                         End If
-                        If InStr(Query(i), "GO") <> 0 Then
-                            Query(i) = Replace(Query(i), "GO", "")
+                        If Trim(Query(i)) = "GO" Then
+                            Query(i) = ""
                         End If
                         pasteText = pasteText & vbCrLf & Query(i)
                         If InStr(Query(i), " WHERE ") <> 0 Then
@@ -914,11 +915,12 @@ Public Class SQLConvert
                     Dim Me2 As String = ""
 
                     ' The separator is rebuilt rather than taken from the template. The first
-                    ' assignment gets a leading space and later ones get a leading comma.
+                    ' assignment gets a leading space and keeps the SET in front of its "[";
+                    ' later ones get a leading comma.
                     If i > 1 Then
                         Query(i) = "," & strAve & " = " & strAve1 & Me2
                     Else
-                        Query(i) = " " & strAve & " = " & strAve1 & Me2
+                        Query(i) = " " & LTrim(Query3(0).Split("[")(0)) & strAve & " = " & strAve1 & Me2
                     End If
 
                     i = i + 1

@@ -29,9 +29,9 @@ Partial Public Class Setting
         b(3) = txtBtnH.Text
         b(4) = txtBtnY.Text
         b(5) = txtBtnX.Text
-        ' Stored as the inverse of what the user typed: an entry of 80 is kept as "20". CInt
-        ' raises an error if txtOpacity is empty or not a whole number.
-        b(6) = (100 - CInt(txtOpacity.Text)).ToString
+        ' Stored as the inverse of what the user typed: an entry of 80 is kept as "20". An
+        ' empty txtOpacity counts as 0.
+        b(6) = (100 - Val(txtOpacity.Text)).ToString
         b(7) = txtWindowX.Text
         b(8) = txtWindowY.Text
         ' Only the second radio button is recorded; "0" means rbtKihon1.

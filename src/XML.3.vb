@@ -13,6 +13,7 @@ Partial Public Class XML
         ' opened, XML that does not fit XML_DATA, or a Setting array that is Nothing. The Catch
         ' records nothing about the exception, so a damaged file and a missing one end the same
         ' way.
+        Dim W_File() As String = Nothing
         Try
             ' The folder comes from the executing assembly's location, not from the current
             ' directory, so the file is looked for beside the program wherever it is started from.
@@ -22,18 +23,15 @@ Partial Public Class XML
             ' XmlSerializer maps the file onto XML_DATA. A root element or layout that does not
             ' fit that type makes Deserialize throw, and the Catch turns that into defaults.
             Dim W_S As New System.Xml.Serialization.XmlSerializer(GetType(XML_DATA))
-            ' FileMode.Open requires the file to exist, so a missing file throws here. This
-            ' constructor overload asks for read and write access, although the file is only read.
-            ' A read-only file, or one in a folder the user cannot write to, also fails here and
-            ' ends in the Catch with all defaults.
-            Dim W_F As New System.IO.FileStream(W_Path, System.IO.FileMode.Open)
+            ' FileMode.Open requires the file to exist, so a missing file throws here. The file is
+            ' only read, so a read-only file, or one in a folder the user cannot write to, is read
+            ' as well. Using closes it even when Deserialize throws.
+            Using W_F As New System.IO.FileStream(W_Path, System.IO.FileMode.Open, System.IO.FileAccess.Read)
 
-            ' The assignment replaces xml as a whole, so any settings held before this call are
-            ' gone once it succeeds.
-            xml = W_S.Deserialize(W_F)
-
-            ' This line is reached only after a successful Deserialize.
-            W_F.Close()
+                ' The assignment replaces xml as a whole, so any settings held before this call are
+                ' gone once it succeeds.
+                xml = W_S.Deserialize(W_F)
+            End Using
 
             ' The program works with 88 entries, indices 0 to 87. A file with fewer entries is
             ' padded rather than rejected, so the values it does hold survive. A file with more
@@ -46,6 +44,8 @@ Partial Public Class XML
                 ' is index 79 gives W_I = 80, and indices 80 to 87 are filled below. A zero-length
                 ' array gives UBound = -1 and W_I = 0, so every entry from 0 to 87 is filled.
                 Dim W_I As Integer = UBound(xml.Setting) + 1
+                ' The file's own entries, put back over the defaults when the Catch is reached below.
+                W_File = xml.Setting
                 ' Preserve keeps the entries just read from the file; without it they would be
                 ' lost and only the padding would remain.
                 ReDim Preserve xml.Setting(87)
@@ -55,15 +55,13 @@ Partial Public Class XML
                 For W_I_2 As Integer = W_I To 87
 
                     ' This condition holds exactly for indices 81 to 87, which get "0", the same
-                    ' value the Catch gives them. Every padded index below 81 gets an empty string
-                    ' instead of its Catch default. For example, padding from W_I = 80 leaves
-                    ' index 80 as "", where the Catch sets "2".
+                    ' value the Catch gives them. A padded index below 81 has its default only in
+                    ' the Catch: for example, padding from W_I = 80 needs "2" at index 80.
                     If W_I_2 = 81 Or W_I_2 = 82 Or W_I_2 = 83 Or W_I_2 = 84 Or W_I_2 = 85 Or W_I_2 = 86 Or W_I_2 = 87 Then
                         xml.Setting(W_I_2) = "0"
                     Else
-                        ' An empty string rather than Nothing, so String members such as Length or
-                        ' Trim can be called on a padded slot without a null reference.
-                        xml.Setting(W_I_2) = ""
+                        ' The Catch sets every default and puts the file's entries back over them.
+                        Throw New System.IO.InvalidDataException()
                     End If
                 Next
             End If
@@ -71,9 +69,10 @@ Partial Public Class XML
         Catch ex As Exception
 
             ' A ReDim without Preserve discards anything read or padded before the exception. The
-            ' result is always the complete default set below, never a mix of file values and
-            ' defaults. Every value is a string, numbers included; readers convert them, as the
-            ' CInt call after the Try does for index 12.
+            ' result is the complete default set below; only a file too short for the padding
+            ' above gets its own entries back over it (W_File), at the end. Every value is a
+            ' string, numbers included; readers convert them, as the CInt call after the Try does
+            ' for index 12.
             ReDim xml.Setting(87)
             xml.Setting(0) = "85"
             xml.Setting(1) = "59"
@@ -183,6 +182,7 @@ Partial Public Class XML
             xml.Setting(85) = "0"
             xml.Setting(86) = "0"
             xml.Setting(87) = "0"
+            If W_File IsNot Nothing Then Array.Copy(W_File, xml.Setting, W_File.Length)
 
         End Try
 

@@ -15,9 +15,9 @@ Partial Public Class XML
             Dim xmlFileName = System.IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location) & "\Setting.xml"
             Dim s = New XmlSerializer(GetType(XML_DATA))
             ' FileMode.Create replaces any existing Setting.xml completely.
-            Dim fs = New System.IO.FileStream(xmlFileName, System.IO.FileMode.Create)
-            s.Serialize(fs, xml)
-            fs.Close()
+            Using fs = New System.IO.FileStream(xmlFileName, System.IO.FileMode.Create)
+                s.Serialize(fs, xml)
+            End Using
 
         Catch ex As Exception
 

@@ -39,12 +39,18 @@ Public Class MenuTests
         Assert.Equal("(0", lines(5))
         Assert.Equal(",'0'", lines(6))
         Assert.Matches("^,'\d\d/\d\d/\d{4} \d\d:\d\d:\d\d'\)$", lines(7))
+        ' GO inside a name stays; only the GO line goes
+        r = Clip(InsertTemplate.Replace("[nm]", "[CATEGORY]"), Sub() f.ctmsTestData.PerformClick())
+        Assert.Equal("           ,[CATEGORY]", r.Split({vbCrLf}, StringSplitOptions.None)(2))
+        Assert.DoesNotContain("GO", r.Replace("CATEGORY", ""))
     End Sub
 
     <Fact>
     Public Sub TestDataFromUpdateTemplate()
         Dim r = Clip(UpdateTemplate, Sub() f.ctmsTestData.PerformClick())
         Assert.Equal("UPDATE [dbo].[users]|   SET [id]  = 0|      ,[nm]  = '0'| WHERE ", r.Replace(vbCrLf, "|"))
+        r = Clip(UpdateTemplate.Replace("[nm]", "[GOODS]"), Sub() f.ctmsTestData.PerformClick())
+        Assert.Contains("      ,[GOODS]  = '0'", r)
     End Sub
 
     <Fact>
@@ -56,6 +62,9 @@ Public Class MenuTests
         Assert.Equal("sb.Append(""INSERT INTO [dbo].[users] "")", lines(0))
         Assert.Equal("sb.Append(""(" & """ & row.id & """ & " "")", lines(5))
         Assert.Equal("sb.Append("",'" & """ & row.nm & """ & "' "")", lines(6))
+        ' UPDATE: the first assignment keeps its SET
+        lines = Clip(UpdateTemplate, Sub() f.ctmsPg.PerformClick()).Split({vbCrLf}, StringSplitOptions.None)
+        Assert.Equal("sb.Append("" SET id = " & """ & row.id & """ & " "")", lines(1))
     End Sub
 
     <Fact>

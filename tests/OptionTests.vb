@@ -19,6 +19,9 @@ Public Class OptionTests
                 Dlg().chkVisible02.Checked = False
                 Dlg().cmbSqltype.SelectedIndex = 3
                 Dlg().chkKanma.Checked = True
+                ' cleared number boxes count as 0
+                Dlg().txtOpacity.Text = ""
+                Dlg().txtWindowX.Text = ""
             End Sub,
             Sub()
                 ' the preview follows the options
@@ -29,6 +32,8 @@ Public Class OptionTests
         f.ctmsOption.PerformClick()
         Assert.Null(m.Failure)
         Assert.Equal("Go", f.btnStart.Text)
+        Assert.Equal("100", f.XML(6))
+        Assert.Equal(0, f.Left)
         Assert.False(f.ctmsAppend.Available)
         Assert.Equal(3, f.ctmsSqltype.SelectedIndex)
         Assert.Equal("SELECT|    a|   ,b|FROM|    t|WHERE|    a = 1|    AND b = 2",

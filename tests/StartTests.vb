@@ -36,5 +36,17 @@ Public Class StartTests
         Assert.Equal(88, loaded._SettingALL.Length)
         Assert.Equal(saved._SettingALL, loaded._SettingALL)
         Assert.Equal("-- 全角", loaded(51))
+        ' a file that another program holds open for reading is read as well
+        Using IO.File.OpenRead(SettingFile)
+            loaded.Load()
+        End Using
+        Assert.Equal(saved._SettingALL, loaded._SettingALL)
+        ' a short file keeps its entries, the rest gets the defaults
+        Dim few As New Global.SQLConvert.XML With {._SettingALL = {"120", "90"}}
+        few.Save()
+        loaded.Load()
+        Assert.Equal({"120", "90", "69"}, {loaded(0), loaded(1), loaded(2)})
+        Assert.Equal("0", loaded(12))
+        Assert.Equal("実行", loaded(45))
     End Sub
 End Class
