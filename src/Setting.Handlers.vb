@@ -1,7 +1,3 @@
-Imports System.Xml
-Imports System.Environment
-
-
 Partial Public Class Setting
     Inherits Form
 
@@ -192,7 +188,7 @@ Partial Public Class Setting
     ''' Normalises the typed number when focus leaves: "007" becomes "7". CLng rounds "2.5" to 2,
     ''' using banker's rounding.
     ''' </summary>
-    Private Sub Obj_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txtSpaceSu.LostFocus
+    Private Sub txtSpaceSu_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txtSpaceSu.LostFocus
 
         If IsNumeric(txtSpaceSu.Text) = True Then
             ' sender is always txtSpaceSu, because this handler is wired only to that box.
@@ -483,15 +479,15 @@ Partial Public Class Setting
 
     End Sub
 
-    Private Sub Label36_Click(ByVal sender As Object, ByVal e As EventArgs) Handles lblVer.Click
+    Private Sub lblVer_Click(ByVal sender As Object, ByVal e As EventArgs) Handles lblVer.Click
         Omake()
     End Sub
 
 
-    Private Sub Label117_Click(ByVal sender As Object, ByVal e As EventArgs) Handles lblCopyright.Click
+    Private Sub lblCopyright_Click(ByVal sender As Object, ByVal e As EventArgs) Handles lblCopyright.Click
         Omake()
     End Sub
-    Private Sub Label35_Click(ByVal sender As Object, ByVal e As EventArgs) Handles lblCompanyName.Click
+    Private Sub lblCompanyName_Click(ByVal sender As Object, ByVal e As EventArgs) Handles lblCompanyName.Click
         Omake()
     End Sub
 
@@ -522,7 +518,7 @@ Partial Public Class Setting
     ''' SuppressKeyPress also stops the KeyPress event, so a rejected key never reaches the box.
     ''' Pasted text is not filtered by this.
     ''' </summary>
-    Private Sub Obj_KeyDown(ByVal sender As Object, _
+    Private Sub txtSpaceSu_KeyDown(ByVal sender As Object, _
         ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSpaceSu.KeyDown
         If KeyChek(e.KeyCode) = True Then
             e.SuppressKeyPress = True
@@ -593,15 +589,15 @@ Partial Public Class Setting
 
 
     ''' <summary>
-    ''' Returns True for keys that should be blocked. Allowed keys are keypad digits (96-105), arrow
-    ''' keys (37-40), top-row digits (48-57), Backspace (8) and Delete (46).
+    ''' Returns True for keys that should be blocked. Allowed keys are keypad digits, arrow keys,
+    ''' top-row digits, Backspace and Delete.
     ''' </summary>
     Public Function KeyChek(ByVal KeyCode As Integer) As Boolean
         ' KeyCode carries no modifier state, so a digit key with Shift held still passes this
         ' check.
-        If (KeyCode >= 96 And KeyCode <= 105) Or ((KeyCode >= 37 And KeyCode <= 40)) Then
+        If (KeyCode >= Keys.NumPad0 And KeyCode <= Keys.NumPad9) Or ((KeyCode >= Keys.Left And KeyCode <= Keys.Down)) Then
             Return False
-        ElseIf KeyCode >= 48 And KeyCode <= 57 Or KeyCode = 8 Or KeyCode = 46 Then
+        ElseIf KeyCode >= Keys.D0 And KeyCode <= Keys.D9 Or KeyCode = Keys.Back Or KeyCode = Keys.Delete Then
             'ＢｓとDelキー用
             Return False
         Else

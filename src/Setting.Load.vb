@@ -1,5 +1,3 @@
-Imports System.Windows.Forms.ListView
-
 Partial Public Class Setting
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,3 @@
-Imports System.Xml
-
 Partial Public Class XML
     '初期化
     Public Sub Init(ByVal SqlType As Integer)

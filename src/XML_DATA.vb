@@ -1,5 +1,3 @@
-Imports System.Xml.Serialization
-
 ''' <summary>
 ''' Field names become XML element names when serialized; renaming one breaks saved files.
 ''' </summary>
