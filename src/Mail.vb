@@ -14,30 +14,30 @@ Public Class Mail
     Private Sub Mail_Load(sender As Object, e As EventArgs) Handles Me.Load
         txtMsg.Text = ""
 
-        txtMsg.Text &= "コメント↓" & Chr(13) & Chr(10)
-        txtMsg.Text &= Chr(13) & Chr(10)
-        txtMsg.Text &= Chr(13) & Chr(10)
-        txtMsg.Text &= Chr(13) & Chr(10)
-        txtMsg.Text &= Chr(13) & Chr(10)
-        txtMsg.Text &= Chr(13) & Chr(10)
+        txtMsg.Text &= "コメント↓" & vbCrLf
+        txtMsg.Text &= vbCrLf
+        txtMsg.Text &= vbCrLf
+        txtMsg.Text &= vbCrLf
+        txtMsg.Text &= vbCrLf
+        txtMsg.Text &= vbCrLf
 
-        txtMsg.Text &= "クリップボードの内容↓" & Chr(13) & Chr(10)
+        txtMsg.Text &= "クリップボードの内容↓" & vbCrLf
         ' Reading the clipboard can throw; the message is then built without its text.
         Try
-            txtMsg.Text &= Clipboard.GetText() & Chr(13) & Chr(10)
+            txtMsg.Text &= Clipboard.GetText() & vbCrLf
         Catch ex As Exception
         End Try
-        txtMsg.Text &= Chr(13) & Chr(10)
-        txtMsg.Text &= Chr(13) & Chr(10)
-        txtMsg.Text &= Chr(13) & Chr(10)
+        txtMsg.Text &= vbCrLf
+        txtMsg.Text &= vbCrLf
+        txtMsg.Text &= vbCrLf
 
-        txtMsg.Text &= "SQLConvert設定↓" & Chr(13) & Chr(10)
+        txtMsg.Text &= "SQLConvert設定↓" & vbCrLf
         If Not IsNothing(Setting) Then
             For i As Integer = 0 To Setting.Length - 1
-                txtMsg.Text &= "    <string>" & Setting(i) & "</string>" & Chr(13) & Chr(10)
+                txtMsg.Text &= "    <string>" & Setting(i) & "</string>" & vbCrLf
             Next
         End If
-        txtMsg.Text &= Chr(13) & Chr(10)
+        txtMsg.Text &= vbCrLf
 
         txtMsg.Focus()
         txtMsg.Select(0, 0)
@@ -46,8 +46,8 @@ Public Class Mail
     Private Sub btnSend_Click(sender As Object, e As EventArgs) Handles btnSend.Click
         'メッセージの本文
         Dim Body As String = ""
-        Body &= "日時：" & Now().ToString("yyyy/MM/dd HH:mm:ss") & Chr(13) & Chr(10)
-        Body &= "Ver ：" & My.Application.Info.Version.ToString & Chr(13) & Chr(10)
+        Body &= "日時：" & Now().ToString("yyyy/MM/dd HH:mm:ss") & vbCrLf
+        Body &= "Ver ：" & My.Application.Info.Version.ToString & vbCrLf
         Body &= txtMsg.Text
         'MailMessageオブジェクトの作成
         Dim msg As New MailMessage(

@@ -213,7 +213,7 @@ Public Class SQLConvert
     ''' </summary>
     Public Function fncDbl(strSQL As String) As String
         Try
-            If fncInStr(strSQL, Chr(34)) = 0 Then
+            If fncInStr(strSQL, ControlChars.Quote) = 0 Then
                 fncDbl = strSQL
                 Exit Function
             End If
@@ -238,7 +238,7 @@ Public Class SQLConvert
                     ' For example, strSql = strSql & "SELECT * " & x & "FROM T " gives SELECT *
                     ' FROM T. A doubled quote closes and reopens, so "a""b" yields ab. Text after
                     ' an unmatched quote is lost.
-                    If Mid(Query(i), inz, 1) = Chr(34) Then
+                    If Mid(Query(i), inz, 1) = ControlChars.Quote Then
                         inyo = inyo + 1
                         If inyo = 1 Then
                             intpos = inz + 1
@@ -544,10 +544,10 @@ Public Class SQLConvert
             Dim Query2() As String
             Dim kakko As Boolean = False
             Dim Param As String
-            Dim strAve As String
-            Dim strAve1 As String
-            Dim strAve2 As String
-            Dim strAverage As String
+            Dim strRetsu As String
+            Dim strAtai As String
+            Dim strMae As String
+            Dim strAto As String
             Dim i As Integer
             ' i is still 0 here, so only the first line decides between the INSERT branch and the
             ' UPDATE-style branch.
@@ -584,24 +584,23 @@ Public Class SQLConvert
                         ' NVARCHAR, and TIME matches DATETIME2 and DATETIMEOFFSET. Matching types
                         ' become a quoted '0', the two datetime types get the current time, and
                         ' anything else becomes an unquoted 0.
-                        Dim Keta As String = Param.Split("(")(1).Split(")")(0)
-                        Dim Me_ As String = ""
+                        Dim strInyo As String = ""
                         '文字型
                         If InStr(Param.ToUpper, "CHAR") <> 0 Or InStr(Param.ToUpper, "DATETIME2") <> 0 _
                             Or InStr(Param.ToUpper, "DATETIMEOFFSET") <> 0 Or InStr(Param.ToUpper, "NCHAR") <> 0 _
                             Or InStr(Param.ToUpper, "NVARCHAR") <> 0 Or InStr(Param.ToUpper, "NVARCHAR") <> 0 _
                             Or InStr(Param.ToUpper, "TIME") <> 0 Or InStr(Param.ToUpper, "VARCHAR") <> 0 Then
-                            Me_ = "'"
+                            strInyo = "'"
                             If InStr(Param.ToUpper, "DATETIME2") <> 0 Or InStr(Param.ToUpper, "DATETIMEOFFSET") <> 0 Then
                                 ' DateString is MM-dd-yyyy and TimeString is HH:mm:ss, so the
                                 ' literal has the form 'MM/dd/yyyy HH:mm:ss'.
-                                strAve1 = Me_ & DateString.Replace("-", "/") & Space(1) & TimeString & Me_
+                                strAtai = strInyo & DateString.Replace("-", "/") & Space(1) & TimeString & strInyo
                             Else
-                                strAve1 = Me_ & "0" & Me_
+                                strAtai = strInyo & "0" & strInyo
                             End If
                         Else
-                            Me_ = ""
-                            strAve1 = Me_ & "0" & Me_
+                            strInyo = ""
+                            strAtai = strInyo & "0" & strInyo
                         End If
                         'ほかのパラメータ
                     Else
@@ -615,34 +614,34 @@ Public Class SQLConvert
                             ' Without a length, DATE also matches DATETIME and SMALLDATETIME, and
                             ' these get the current time. Other listed types get '0', and unlisted
                             ' ones such as INT get 0.
-                            Dim Me_ As String = "'"
+                            Dim strInyo As String = "'"
                             If InStr(Param.ToUpper, "DATE") <> 0 Or InStr(Param.ToUpper, "DATETIME") <> 0 Then
-                                strAve1 = Me_ & DateString.Replace("-", "/") & Space(1) & TimeString & Me_
+                                strAtai = strInyo & DateString.Replace("-", "/") & Space(1) & TimeString & strInyo
                             Else
-                                strAve1 = Me_ & "0" & Me_
+                                strAtai = strInyo & "0" & strInyo
                             End If
                         Else
-                            Dim Me_ As String = ""
-                            strAve1 = Me_ & "0" & Me_
+                            Dim strInyo As String = ""
+                            strAtai = strInyo & "0" & strInyo
                         End If
                     End If
-                    strAve2 = ""
-                    strAverage = ""
+                    strMae = ""
+                    strAto = ""
 
                     ' The value list keeps the template's punctuation. A line starting with "("
                     ' opens with "(", any other line gets ",", and a trailing ")" is kept. For
                     ' example, "(<a, int,>" becomes "(0" and ",<b, char(1),>)" becomes ",'0')".
                     If Len(Trim(Query(i))) > 0 Then
                         If Microsoft.VisualBasic.Left(Trim(Query(i)), 1) = "(" Then
-                            strAve2 = "("
+                            strMae = "("
                         Else
-                            strAve2 = ","
+                            strMae = ","
                         End If
                         If Microsoft.VisualBasic.Right(Trim(Query(i)), 1) = ")" Then
-                            strAverage = ")"
+                            strAto = ")"
                         End If
                     End If
-                    Param = strAve2 & strAve1 & strAverage
+                    Param = strMae & strAtai & strAto
                     Query(i) = Param
                     i = i + 1
                 End While
@@ -669,31 +668,30 @@ Public Class SQLConvert
                         Exit While
                     End If
                     Param = Query2(1).Split(",")(1)
-                    Dim strAve_sentaku() As String = Query(i).Split("=")
-                    If UBound(strAve_sentaku) = 0 Then
+                    Dim strRyohen() As String = Query(i).Split("=")
+                    If UBound(strRyohen) = 0 Then
                         Exit While
                     End If
                     ' Everything before "=" is kept, including any leading comma from the
                     ' template, which is why no "," is added below.
-                    strAve = strAve_sentaku(0)
+                    strRetsu = strRyohen(0)
                     '桁数のあるパラメータの場合
                     If InStr(Param.ToUpper, "(") <> 0 Then
-                        Dim Keta As String = Param.Split("(")(1).Split(")")(0)
-                        Dim Me_ As String = ""
+                        Dim strInyo As String = ""
                         '文字型
                         If InStr(Param.ToUpper, "CHAR") <> 0 Or InStr(Param.ToUpper, "DATETIME2") <> 0 _
                             Or InStr(Param.ToUpper, "DATETIMEOFFSET") <> 0 Or InStr(Param.ToUpper, "NCHAR") <> 0 _
                             Or InStr(Param.ToUpper, "NVARCHAR") <> 0 Or InStr(Param.ToUpper, "NVARCHAR") <> 0 _
                             Or InStr(Param.ToUpper, "TIME") <> 0 Or InStr(Param.ToUpper, "VARCHAR") <> 0 Then
-                            Me_ = "'"
+                            strInyo = "'"
                             If InStr(Param.ToUpper, "DATETIME2") <> 0 Or InStr(Param.ToUpper, "DATETIMEOFFSET") <> 0 Then
-                                strAve1 = Me_ & DateString.Replace("-", "/") & Space(1) & TimeString & Me_
+                                strAtai = strInyo & DateString.Replace("-", "/") & Space(1) & TimeString & strInyo
                             Else
-                                strAve1 = Me_ & "0" & Me_
+                                strAtai = strInyo & "0" & strInyo
                             End If
                         Else
-                            Me_ = ""
-                            strAve1 = Me_ & "0" & Me_
+                            strInyo = ""
+                            strAtai = strInyo & "0" & strInyo
                         End If
                         'ほかのパラメータ
                     Else
@@ -704,31 +702,30 @@ Public Class SQLConvert
                         Or InStr(Param.ToUpper, "SMALLDATETIME") <> 0 Or InStr(Param.ToUpper, "SQL_VARIANT") <> 0 Or InStr(Param.ToUpper, "TEXT") <> 0 _
                         Or InStr(Param.ToUpper, "TINYINT") <> 0 Or InStr(Param.ToUpper, "UNIQUEIDENTIFIER") <> 0 Or InStr(Param.ToUpper, "VARCHAR") <> 0 _
                         Or InStr(Param.ToUpper, "XML") <> 0 Then
-                            Dim Me_ As String = "'"
-                            Me_ = "'"
+                            Dim strInyo As String = "'"
                             If InStr(Param.ToUpper, "DATE") <> 0 Or InStr(Param.ToUpper, "DATETIME") <> 0 Then
-                                strAve1 = Me_ & DateString.Replace("-", "/") & Space(1) & TimeString & Me_
+                                strAtai = strInyo & DateString.Replace("-", "/") & Space(1) & TimeString & strInyo
                             Else
-                                strAve1 = Me_ & "0" & Me_
+                                strAtai = strInyo & "0" & strInyo
                             End If
                         Else
-                            Dim Me_ As String = ""
-                            strAve1 = Me_ & "0" & Me_
+                            Dim strInyo As String = ""
+                            strAtai = strInyo & "0" & strInyo
                         End If
                     End If
-                    strAve2 = ""
-                    strAverage = ""
+                    strMae = ""
+                    strAto = ""
 
                     If Len(Trim(Query(i))) > 0 Then
                         If Microsoft.VisualBasic.Left(Trim(Query(i)), 1) = "(" Then
-                            strAve2 = "("
+                            strMae = "("
                         End If
                         If Microsoft.VisualBasic.Right(Trim(Query(i)), 1) = ")" Then
-                            strAverage = ")"
+                            strAto = ")"
                         End If
                     End If
-                    Param = strAve2 & strAve1 & strAverage
-                    Query(i) = strAve & " = " & Param
+                    Param = strMae & strAtai & strAto
+                    Query(i) = strRetsu & " = " & Param
                     i = i + 1
                 End While
                 pasteText = Query(0)
@@ -771,9 +768,8 @@ Public Class SQLConvert
             Dim Query2() As String
             Dim kakko As Boolean = False
             Dim Param As String
-            Dim strAve As String
-            Dim strAve1 As String
-            Dim strAverage As String
+            Dim strRetsu As String
+            Dim strAtai As String
             Dim i As Integer
             Dim j As Integer
             If InStr(Query(i).ToUpper, "INSERT") <> 0 Then
@@ -802,24 +798,23 @@ Public Class SQLConvert
                     ' in the same order as the values. A line without "[" throws, and the whole
                     ' input is returned.
                     Dim Query3() As String = Query(j).Split("[")
-                    strAve = Query3(1).Split("]")(0)
+                    strRetsu = Query3(1).Split("]")(0)
                     '桁数のあるパラメータの場合
                     If InStr(Param.ToUpper, "(") <> 0 Then
-                        Dim Keta As String = Param.Split("(")(1).Split(")")(0)
-                        Dim Me_ As String
+                        Dim strInyo As String
                         '文字型
                         If InStr(Param.ToUpper, "CHAR") <> 0 Or InStr(Param.ToUpper, "DATETIME2") <> 0 _
                         Or InStr(Param.ToUpper, "DATETIMEOFFSET") <> 0 Or InStr(Param.ToUpper, "NCHAR") <> 0 _
                         Or InStr(Param.ToUpper, "NVARCHAR") <> 0 Or InStr(Param.ToUpper, "NVARCHAR") <> 0 _
                         Or InStr(Param.ToUpper, "TIME") <> 0 Or InStr(Param.ToUpper, "VARCHAR") <> 0 Then
-                            Me_ = "'"
+                            strInyo = "'"
                         Else
-                            Me_ = ""
+                            strInyo = ""
                         End If
                         ' Each value breaks out of the string literal around the variable. With
                         ' ctmsPgHensu set to "row." and a column Name of type varchar(10), the
                         ' value reads '" & row.Name & "'.
-                        strAve1 = Me_ & "" & Chr(34) & " & " & ctmsPgHensu.Text & strAve & " & " & Chr(34) & "" & Me_
+                        strAtai = strInyo & "" & ControlChars.Quote & " & " & ctmsPgHensu.Text & strRetsu & " & " & ControlChars.Quote & "" & strInyo
                     Else
                         'Null許可の場合
                         If InStr(Param.ToUpper, "DATE") <> 0 Or InStr(Param.ToUpper, "DATETIME") <> 0 Or InStr(Param.ToUpper, "FLOAT") <> 0 _
@@ -828,28 +823,27 @@ Public Class SQLConvert
                         Or InStr(Param.ToUpper, "SMALLDATETIME") <> 0 Or InStr(Param.ToUpper, "SQL_VARIANT") <> 0 Or InStr(Param.ToUpper, "TEXT") <> 0 _
                         Or InStr(Param.ToUpper, "TINYINT") <> 0 Or InStr(Param.ToUpper, "UNIQUEIDENTIFIER") <> 0 Or InStr(Param.ToUpper, "VARCHAR") <> 0 _
                         Or InStr(Param.ToUpper, "XML") <> 0 Then
-                            Dim Me_ As String = "'"
-                            Me_ = "'"
-                            strAve1 = Me_ & "" & Chr(34) & " & " & ctmsPgHensu.Text & strAve & " & " & Chr(34) & "" & Me_
+                            Dim strInyo As String = "'"
+                            strAtai = strInyo & "" & ControlChars.Quote & " & " & ctmsPgHensu.Text & strRetsu & " & " & ControlChars.Quote & "" & strInyo
                         Else
-                            Dim Me_ As String = ""
-                            strAve1 = Me_ & "" & Chr(34) & " & " & ctmsPgHensu.Text & strAve & " & " & Chr(34) & "" & Me_
+                            Dim strInyo As String = ""
+                            strAtai = strInyo & "" & ControlChars.Quote & " & " & ctmsPgHensu.Text & strRetsu & " & " & ControlChars.Quote & "" & strInyo
                         End If
                     End If
-                    Dim Me1 As String = ""
-                    Dim Me2 As String = ""
+                    Dim strMae As String = ""
+                    Dim strAto As String = ""
 
                     If Len(Trim(Query(i))) > 0 Then
                         If Microsoft.VisualBasic.Left(Trim(Query(i)), 1) = "(" Then
-                            Me1 = "("
+                            strMae = "("
                         Else
-                            Me1 = ","
+                            strMae = ","
                         End If
                         If Microsoft.VisualBasic.Right(Trim(Query(i)), 1) = ")" Then
-                            Me2 = ")"
+                            strAto = ")"
                         End If
                     End If
-                    Param = Me1 & strAve1 & Me2
+                    Param = strMae & strAtai & strAto
                     Query(i) = Param
                     i = i + 1
                     j = j + 1
@@ -874,28 +868,27 @@ Public Class SQLConvert
                         Exit While
                     End If
                     Param = Query2(1).Split(",")(1)
-                    Dim strAve_sentaku() As String = Query(i).Split("=")
-                    If UBound(strAve_sentaku) = 0 Then
+                    Dim strRyohen() As String = Query(i).Split("=")
+                    If UBound(strRyohen) = 0 Then
                         Exit While
                     End If
-                    Dim Query3() As String = strAve_sentaku(0).Split("]")
+                    Dim Query3() As String = strRyohen(0).Split("]")
                     ' The column name is the text between the first "[" and "]" before "=". A line
                     ' without "[" throws and the input is returned.
-                    strAve = Query3(0).Split("[")(1)
+                    strRetsu = Query3(0).Split("[")(1)
                     '桁数のあるパラメータの場合
                     If InStr(Param.ToUpper, "(") <> 0 Then
-                        Dim Keta As String = Param.Split("(")(1).Split(")")(0)
-                        Dim Me_ As String
+                        Dim strInyo As String
                         '文字型
                         If InStr(Param.ToUpper, "CHAR") <> 0 Or InStr(Param.ToUpper, "DATETIME2") <> 0 _
                         Or InStr(Param.ToUpper, "DATETIMEOFFSET") <> 0 Or InStr(Param.ToUpper, "NCHAR") <> 0 _
                         Or InStr(Param.ToUpper, "NVARCHAR") <> 0 Or InStr(Param.ToUpper, "NVARCHAR") <> 0 _
                         Or InStr(Param.ToUpper, "TIME") <> 0 Or InStr(Param.ToUpper, "VARCHAR") <> 0 Then
-                            Me_ = "'"
+                            strInyo = "'"
                         Else
-                            Me_ = ""
+                            strInyo = ""
                         End If
-                        strAve1 = Me_ & "" & Chr(34) & " & " & ctmsPgHensu.Text & strAve & " & " & Chr(34) & "" & Me_
+                        strAtai = strInyo & "" & ControlChars.Quote & " & " & ctmsPgHensu.Text & strRetsu & " & " & ControlChars.Quote & "" & strInyo
                     Else
                         'Null許可の場合
                         If InStr(Param.ToUpper, "DATE") <> 0 Or InStr(Param.ToUpper, "DATETIME") <> 0 Or InStr(Param.ToUpper, "FLOAT") <> 0 _
@@ -904,23 +897,23 @@ Public Class SQLConvert
                         Or InStr(Param.ToUpper, "SMALLDATETIME") <> 0 Or InStr(Param.ToUpper, "SQL_VARIANT") <> 0 Or InStr(Param.ToUpper, "TEXT") <> 0 _
                         Or InStr(Param.ToUpper, "TINYINT") <> 0 Or InStr(Param.ToUpper, "UNIQUEIDENTIFIER") <> 0 Or InStr(Param.ToUpper, "VARCHAR") <> 0 _
                         Or InStr(Param.ToUpper, "XML") <> 0 Then
-                            Dim Me_ As String = "'"
-                            strAve1 = Me_ & "" & Chr(34) & " & " & ctmsPgHensu.Text & strAve & " & " & Chr(34) & "" & Me_
+                            Dim strInyo As String = "'"
+                            strAtai = strInyo & "" & ControlChars.Quote & " & " & ctmsPgHensu.Text & strRetsu & " & " & ControlChars.Quote & "" & strInyo
                         Else
-                            Dim Me_ As String = ""
-                            strAve1 = Me_ & "" & Chr(34) & " & " & ctmsPgHensu.Text & strAve & " & " & Chr(34) & "" & Me_
+                            Dim strInyo As String = ""
+                            strAtai = strInyo & "" & ControlChars.Quote & " & " & ctmsPgHensu.Text & strRetsu & " & " & ControlChars.Quote & "" & strInyo
                         End If
                     End If
-                    Dim Me1 As String = ""
-                    Dim Me2 As String = ""
+                    Dim strMae As String = ""
+                    Dim strAto As String = ""
 
                     ' The separator is rebuilt rather than taken from the template. The first
                     ' assignment gets a leading space and keeps the SET in front of its "[";
                     ' later ones get a leading comma.
                     If i > 1 Then
-                        Query(i) = "," & strAve & " = " & strAve1 & Me2
+                        Query(i) = "," & strRetsu & " = " & strAtai & strAto
                     Else
-                        Query(i) = " " & LTrim(Query3(0).Split("[")(0)) & strAve & " = " & strAve1 & Me2
+                        Query(i) = " " & LTrim(Query3(0).Split("[")(0)) & strRetsu & " = " & strAtai & strAto
                     End If
 
                     i = i + 1
