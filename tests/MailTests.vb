@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Linq
-Imports System.Windows.Forms
 
 ''' <summary>作者へ要望・不具合を報告: the menu item opens the mail form, 送信 delivers to stubs/smtp_server.py.</summary>
 Public Class MailTests

@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ''' <summary>The context-menu clipboard tools, clicked as the program wires them.</summary>
 Public Class MenuTests
     Inherits MainFormTest

@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ''' <summary>オプション: the dialog opened from the menu, as a user works it.</summary>
 Public Class OptionTests
     Inherits MainFormTest

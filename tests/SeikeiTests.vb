@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ''' <summary>SQL整形 and SQL一行 through Start, as the button, the menu and the shortcut run it.</summary>
 Public Class SeikeiTests
     Inherits MainFormTest
