@@ -1205,7 +1205,7 @@ Public Class SQLConvert
                 Continue While
             ElseIf c = "-"c AndAlso j < n AndAlso strSQL(j) = "-"c Then
                 k = "C"c
-                j = strSQL.IndexOfAny({ChrW(13), ChrW(10)}, i)
+                j = strSQL.IndexOfAny({ControlChars.Cr, ControlChars.Lf}, i)
                 If j < 0 Then j = n
             ElseIf c = "/"c AndAlso j < n AndAlso strSQL(j) = "*"c Then
                 k = "C"c
