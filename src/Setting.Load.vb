@@ -369,7 +369,6 @@ Partial Public Class Setting
         chkHikakuTakasa.Checked = False
         chkAndOrTakasa.Checked = False
         chkBichosei2.Checked = False
-        chkDbl.Checked = False
         txtIndexSu.Text = "4"
         chkMigisoroe.Checked = False
         chkHyoName.Checked = False
